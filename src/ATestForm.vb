@@ -6,7 +6,7 @@ Imports System.Data.OleDb
 ''' </summary>
 Public Class ATestForm
     Private Const PutDoBaze As String = "L.mdb"
-    Private Const PutDoSlika As String = "slike\"
+    Private Const PutDoSlika As String = "slike/"
     Dim sviPodaci As New DataSet
     Dim trenutniRecord As Integer = 0
     Private nTacan As Integer
@@ -38,8 +38,8 @@ Public Class ATestForm
     Dim sPoruka As String
     Private conn As OleDbConnection
     Private Adapter As OleDbDataAdapter = New OleDbDataAdapter
-    Dim PathBottonOk As String = "slike\ok.png"
-    Dim PathBottonError As String = "slike\error.png"
+    Dim PathBottonOk As String = "slike/ok.png"
+    Dim PathBottonError As String = "slike/error.png"
 
     ''' <summary>
     ''' This closes the connection that the load leaves open after the fill.
@@ -87,9 +87,9 @@ Public Class ATestForm
         Catch
         End Try
         ' These loads sit outside the Try, so a missing letter image throws out of Load.
-        btnA.Image = Image.FromFile("slike\slovoA.png")
-        btnB.Image = Image.FromFile("slike\slovoB.png")
-        btnC.Image = Image.FromFile("slike\slovoC.png")
+        btnA.Image = Image.FromFile("slike/slovoA.png")
+        btnB.Image = Image.FromFile("slike/slovoB.png")
+        btnC.Image = Image.FromFile("slike/slovoC.png")
 
     End Sub
     Private Sub btnPrethodni_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrethodni.Click
@@ -123,9 +123,9 @@ Public Class ATestForm
         btnC.Text = ""
 
 
-        btnA.Image = Image.FromFile("slike\slovoA.png")
-        btnB.Image = Image.FromFile("slike\slovoB.png")
-        btnC.Image = Image.FromFile("slike\slovoC.png")
+        btnA.Image = Image.FromFile("slike/slovoA.png")
+        btnB.Image = Image.FromFile("slike/slovoB.png")
+        btnC.Image = Image.FromFile("slike/slovoC.png")
         txtA.BackColor = Color.LightYellow
         txtB.BackColor = Color.LightYellow
         txtC.BackColor = Color.LightYellow
@@ -155,9 +155,9 @@ Public Class ATestForm
         btnC.Text = ""
 
 
-        btnA.Image = Image.FromFile("slike\slovoA.png")
-        btnB.Image = Image.FromFile("slike\slovoB.png")
-        btnC.Image = Image.FromFile("slike\slovoC.png")
+        btnA.Image = Image.FromFile("slike/slovoA.png")
+        btnB.Image = Image.FromFile("slike/slovoB.png")
+        btnC.Image = Image.FromFile("slike/slovoC.png")
         txtA.BackColor = Color.LightYellow
         txtB.BackColor = Color.LightYellow
         txtC.BackColor = Color.LightYellow

@@ -12,7 +12,7 @@ Public Class PracticeForm
     Dim nSumNegativan As Integer
     Dim lOdgovoreno As Boolean
     Const PutDoBaze As String = "L.mdb"
-    Const PutDoSlika As String = "slike\"
+    Const PutDoSlika As String = "slike/"
     Dim counter As Integer = 0                          'brojac za timer
     Dim nOdgovoreno As Integer = 0                      'broj odgovorenih pitanja
     Dim nBrPit As Integer = 0                           'broj tekuceg pitanja

@@ -5,7 +5,7 @@ Public Class PspTestForm
     ''' The database file is resolved against Application.StartupPath.
     ''' </summary>
     Const PutDoBaze As String = "L.mdb"
-    Const PutDoSlika As String = "slike\"
+    Const PutDoSlika As String = "slike/"
     Dim sviPodaci As New DataSet
     ''' <summary>
     ''' A zero-based row index into the loaded table, not the question number. The question
@@ -38,8 +38,8 @@ Public Class PspTestForm
 
     Private conn As OleDbConnection
     Private Adapter As New OleDbDataAdapter 'Omogucava puniti dataset
-    Dim PathBottonOk As String = "slike\ok.png"
-    Dim PathBottonError As String = "slike\error.png"
+    Dim PathBottonOk As String = "slike/ok.png"
+    Dim PathBottonError As String = "slike/error.png"
 
     Private Sub btnZatvori_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnZatvori.Click
         ' Closes the connection that Load left open after Fill.
@@ -86,9 +86,9 @@ Public Class PspTestForm
 
         ' These paths are relative to the current directory, not to Application.StartupPath as
         ' the database is. They are outside the Try, so a missing file stops loading.
-        btnA.Image = Image.FromFile("slike\slovoA.png")
-        btnB.Image = Image.FromFile("slike\slovoB.png")
-        btnC.Image = Image.FromFile("slike\slovoC.png")
+        btnA.Image = Image.FromFile("slike/slovoA.png")
+        btnB.Image = Image.FromFile("slike/slovoB.png")
+        btnC.Image = Image.FromFile("slike/slovoC.png")
 
     End Sub
 
@@ -118,9 +118,9 @@ Public Class PspTestForm
         btnA.Text = ""
         btnB.Text = ""
         btnC.Text = ""
-        btnA.Image = Image.FromFile("slike\slovoA.png")
-        btnB.Image = Image.FromFile("slike\slovoB.png")
-        btnC.Image = Image.FromFile("slike\slovoC.png")
+        btnA.Image = Image.FromFile("slike/slovoA.png")
+        btnB.Image = Image.FromFile("slike/slovoB.png")
+        btnC.Image = Image.FromFile("slike/slovoC.png")
 
         txtA.BackColor = Color.LightYellow
         txtB.BackColor = Color.LightYellow
@@ -153,9 +153,9 @@ Public Class PspTestForm
         btnA.Text = ""
         btnB.Text = ""
         btnC.Text = ""
-        btnA.Image = Image.FromFile("slike\slovoA.png")
-        btnB.Image = Image.FromFile("slike\slovoB.png")
-        btnC.Image = Image.FromFile("slike\slovoC.png")
+        btnA.Image = Image.FromFile("slike/slovoA.png")
+        btnB.Image = Image.FromFile("slike/slovoB.png")
+        btnC.Image = Image.FromFile("slike/slovoC.png")
 
         txtA.BackColor = Color.LightYellow
         txtB.BackColor = Color.LightYellow

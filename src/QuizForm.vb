@@ -2,7 +2,7 @@ Imports System.Data.OleDb
 
 Public Class QuizForm
     Const PutDoBaze As String = "L.mdb"
-    Const PutDoSlika As String = "slike\"
+    Const PutDoSlika As String = "slike/"
     Dim sviPodaci As New DataSet
     Dim trenutniRecord As Integer = 0
     '-----------------------------definisanje promjenljivih -----------------------------------------
@@ -30,8 +30,8 @@ Public Class QuizForm
     Private Adapter As New OleDbDataAdapter
 
     'Make button
-    Dim PathBottonOk As String = "slike\ok.png"
-    Dim PathBottonError As String = "slike\error.png"
+    Dim PathBottonOk As String = "slike/ok.png"
+    Dim PathBottonError As String = "slike/error.png"
 
     Private Sub btnZatvori_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnZatvori.Click
         ' Fill leaves the connection open because it was already open, so it is closed here.
@@ -61,9 +61,9 @@ Public Class QuizForm
         Catch
         End Try
         'Image for button
-        btnA.Image = Image.FromFile("slike\slovoA.png")
-        btnB.Image = Image.FromFile("slike\slovoB.png")
-        btnC.Image = Image.FromFile("slike\slovoC.png")
+        btnA.Image = Image.FromFile("slike/slovoA.png")
+        btnB.Image = Image.FromFile("slike/slovoB.png")
+        btnC.Image = Image.FromFile("slike/slovoC.png")
     End Sub
 
     Private Sub btnPrethodni_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrethodni.Click
@@ -98,9 +98,9 @@ Public Class QuizForm
         btnC.Text = ""
 
         'dodavanje slike licitarske
-        btnA.Image = Image.FromFile("slike\slovoA.png")
-        btnB.Image = Image.FromFile("slike\slovoB.png")
-        btnC.Image = Image.FromFile("slike\slovoC.png")
+        btnA.Image = Image.FromFile("slike/slovoA.png")
+        btnB.Image = Image.FromFile("slike/slovoB.png")
+        btnC.Image = Image.FromFile("slike/slovoC.png")
 
 
         'vrati na obicnu boju
@@ -137,9 +137,9 @@ Public Class QuizForm
         btnC.Text = ""
 
         'dodavanje slike licitarske
-        btnA.Image = Image.FromFile("slike\slovoA.png")
-        btnB.Image = Image.FromFile("slike\slovoB.png")
-        btnC.Image = Image.FromFile("slike\slovoC.png")
+        btnA.Image = Image.FromFile("slike/slovoA.png")
+        btnB.Image = Image.FromFile("slike/slovoB.png")
+        btnC.Image = Image.FromFile("slike/slovoC.png")
 
         'vrati na obicnu boju
         txtA.BackColor = Color.LightYellow

@@ -8,7 +8,7 @@ Public Class frmPriKolovoz
     ''' Relative to the current working directory, unlike the database path, which is built from
     ''' Application.StartupPath.
     ''' </summary>
-    Const PutDoSlika As String = "slike\"
+    Const PutDoSlika As String = "slike/"
     Dim sviPodaci As New DataSet
 
     Private Sub btnZatvori_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnZatvori.Click
@@ -62,7 +62,7 @@ Public Class frmPriKolovoz
     Private Sub prikazisliku()
         Dim putslike As String
         If (sviPodaci.Tables.Count > 0 AndAlso sviPodaci.Tables(0).Rows.Count > 0) Then
-            ' A sif_slike of 17 gives slike\17.qs.
+            ' A sif_slike of 17 gives slike/17.qs.
             putslike = PutDoSlika & sviPodaci.Tables(0).Rows(trenutniRecord).Item("sif_slike").ToString & ".qs"
             picZnak.Image = Image.FromFile(putslike)
             txtOdgovor.Text = sviPodaci.Tables(0).Rows(trenutniRecord).Item("odgovor").ToString

@@ -11,7 +11,7 @@ Public Class frmPriOstalo
     ''' This path is relative to the current directory, while the database path is built from
     ''' StartupPath.
     ''' </summary>
-    Const PutDoSlika = "slike\"
+    Const PutDoSlika = "slike/"
     Dim sviPodaci As New DataSet
     '-------------------------------------------------------------------
     Dim trenutniRecord As Integer = 0
@@ -58,7 +58,7 @@ Public Class frmPriOstalo
     '----------------------------------------------------------------------------
     Private Sub prikazisliku()
         If sviPodaci.Tables.Count > 0 AndAlso sviPodaci.Tables(0).Rows.Count > 0 Then
-            ' The file name is sif_slike plus ".qs", so 12 gives "slike\12.qs".
+            ' The file name is sif_slike plus ".qs", so 12 gives "slike/12.qs".
             Dim putSlike As String = PutDoSlika & sviPodaci.Tables(0).Rows(trenutniRecord).Item("sif_slike").ToString & ".qs"
             picZnak.Image = Image.FromFile(putSlike)
             txtOdgovor.Text = sviPodaci.Tables(0).Rows(trenutniRecord).Item("odgovor").ToString

@@ -3,7 +3,7 @@ Imports System.Data.OleDb
 
 Public Class frmPriSaobracajac
     Private Const PutDoBaze As String = "L.mdb"
-    Private Const PutDoSlika As String = "slike\"
+    Private Const PutDoSlika As String = "slike/"
     Private sviPodaci As New DataSet
     ''' <summary>
     ''' Zero-based row index into Tables(0), kept between 0 and Rows.Count - 1 by the Prev and Next
@@ -54,7 +54,7 @@ Private Sub prikazisliku()
     If (sviPodaci.Tables.Count = 0) Then Return
     If (sviPodaci.Tables(0).Rows.Count = 0) Then Return
 
-    ' The picture file is "slike\" + sif_slike + ".qs", e.g. code 12 gives slike\12.qs, resolved
+    ' The picture file is "slike/" + sif_slike + ".qs", e.g. code 12 gives slike/12.qs, resolved
     ' against the current directory rather than the startup folder.
     Dim nazivSlike As String = PutDoSlika & sviPodaci.Tables(0).Rows(trenutniRecord).Item("sif_slike").ToString & ".qs"
     picZnak.Image = Image.FromFile(nazivSlike)

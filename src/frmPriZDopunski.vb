@@ -10,7 +10,7 @@ Public Class frmPriZDopunski
     End Sub
 
     Private Const PutDoBaze As String = "L.mdb"
-    Private Const PutDoSlika As String = "slike\"
+    Private Const PutDoSlika As String = "slike/"
     Private sviPodaci As New DataSet
     ''' <summary>
     ''' Index into the first table's rows. It starts at the first sign and is kept between 0 and the
@@ -52,7 +52,7 @@ Public Class frmPriZDopunski
         If sviPodaci.Tables.Count > 0 Then
             If sviPodaci.Tables(0).Rows.Count > 0 Then
                 ' The picture is the sif_slike value plus ".qs" in the slike folder, so "12" gives
-                ' "slike\12.qs".
+                ' "slike/12.qs".
                 Dim slika = PutDoSlika & sviPodaci.Tables(0).Rows(trenutniRecord).Item("sif_slike").ToString & ".qs"
                 picZnak.Image = Image.FromFile(slika)
                 txtSlika.Text = sviPodaci.Tables(0).Rows(trenutniRecord).Item("sif_slike").ToString

@@ -10,7 +10,7 @@ Public Class frmPriZObavest
     End Sub
 
     Private Const PutDoBaze As String = "L.mdb"
-    Private Const PutDoSlika As String = "slike\"
+    Private Const PutDoSlika As String = "slike/"
     Private sviPodaci As New DataSet
     ''' <summary>
     ''' Row index into the first table. It begins at 0 and the buttons keep it within the loaded
@@ -52,7 +52,7 @@ Public Class frmPriZObavest
         If sviPodaci.Tables.Count > 0 Then
             If sviPodaci.Tables(0).Rows.Count > 0 Then
                 ' The file name is built from sif_slike and ".qs" under slike, for example "7"
-                ' becomes "slike\7.qs".
+                ' becomes "slike/7.qs".
                 Dim slika = PutDoSlika & sviPodaci.Tables(0).Rows(trenutniRecord).Item("sif_slike").ToString & ".qs"
                 picZnak.Image = Image.FromFile(slika)
                 txtSlika.Text = sviPodaci.Tables(0).Rows(trenutniRecord).Item("sif_slike").ToString

@@ -8,7 +8,7 @@ Public Class frmPriZZabrane
     ''' Relative path, so pictures are looked up under the current working directory, not under
     ''' Application.StartupPath as the database is.
     ''' </summary>
-    Const PutDoSlika As String = "slike\"
+    Const PutDoSlika As String = "slike/"
 
     Private sviPodaci As New DataSet
     ''' <summary>
@@ -66,7 +66,7 @@ Public Class frmPriZZabrane
         ' With no table or no rows, the controls are left unchanged.
         If sviPodaci.Tables.Count > 0 AndAlso sviPodaci.Tables(0).Rows.Count > 0 Then
             ' The picture file is named by sif_slike plus ".qs", e.g. sif_slike 12 gives
-            ' "slike\12.qs".
+            ' "slike/12.qs".
             Dim putimePrve As String = PutDoSlika & sviPodaci.Tables(0).Rows(trenutniRecord).Item("sif_slike").ToString & ".qs"
             ' Image.FromFile keeps the picture file open while the image is in use.
             picZnak.Image = Image.FromFile(putimePrve)

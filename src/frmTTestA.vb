@@ -5,7 +5,7 @@ Imports System.Data.OleDb
 ''' </summary>
 Public Class frmTTestA
     Const PutDoBaze As String = "L.mdb"
-    Const PutDoSlika As String = "slike\"
+    Const PutDoSlika As String = "slike/"
     Dim sviPodaci As DataSet = New DataSet
     Dim trenutniRecord As Integer = 0
     Dim nTacan, nNegativan, nUkuNegativan As Integer
@@ -31,8 +31,8 @@ Public Class frmTTestA
     Dim conn As OleDbConnection
     Dim Adapter As OleDbDataAdapter = New OleDbDataAdapter
     '----------------------------------------
-    Dim PathBottonOk As String = "slike\ok.png"
-    Dim PathBottonError As String = "slike\error.png"
+    Dim PathBottonOk As String = "slike/ok.png"
+    Dim PathBottonError As String = "slike/error.png"
     Private Sub btnZatvori_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnZatvori.Click
         conn.Close()
         Me.Close()
@@ -70,9 +70,9 @@ Public Class frmTTestA
         End Try
         ' These paths, outside the Try, resolve against the current directory rather than
         ' StartupPath.
-        btnA.Image = Image.FromFile("slike\slovoA.png")
-        btnB.Image = Image.FromFile("slike\slovoB.png")
-        btnC.Image = Image.FromFile("slike\slovoC.png")
+        btnA.Image = Image.FromFile("slike/slovoA.png")
+        btnB.Image = Image.FromFile("slike/slovoB.png")
+        btnC.Image = Image.FromFile("slike/slovoC.png")
     End Sub
 
     Private Sub btnPrethodni_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrethodni.Click
@@ -96,9 +96,9 @@ Public Class frmTTestA
         btnA.Text = ""
         btnB.Text = ""
         btnC.Text = ""
-        btnA.Image = Image.FromFile("slike\slovoA.png")
-        btnB.Image = Image.FromFile("slike\slovoB.png")
-        btnC.Image = Image.FromFile("slike\slovoC.png")
+        btnA.Image = Image.FromFile("slike/slovoA.png")
+        btnB.Image = Image.FromFile("slike/slovoB.png")
+        btnC.Image = Image.FromFile("slike/slovoC.png")
         txtA.BackColor = Color.LightYellow
         txtB.BackColor = Color.LightYellow
         txtC.BackColor = Color.LightYellow
@@ -121,9 +121,9 @@ Public Class frmTTestA
         btnA.Text = ""
         btnB.Text = ""
         btnC.Text = ""
-        btnA.Image = Image.FromFile("slike\slovoA.png")
-        btnB.Image = Image.FromFile("slike\slovoB.png")
-        btnC.Image = Image.FromFile("slike\slovoC.png")
+        btnA.Image = Image.FromFile("slike/slovoA.png")
+        btnB.Image = Image.FromFile("slike/slovoB.png")
+        btnC.Image = Image.FromFile("slike/slovoC.png")
         txtA.BackColor = Color.LightYellow
         txtB.BackColor = Color.LightYellow
         txtC.BackColor = Color.LightYellow

@@ -2,7 +2,7 @@ Imports System.Data.OleDb
 
 Public Class frmTTestB
    Const PutDoBaze = "L.mdb"
-   Const PutDoSlika = "slike\"
+   Const PutDoSlika = "slike/"
    Dim sviPodaci As New DataSet	'svi podaci iz tabele
    Dim trenutniRecord As Integer = 0	   ' indeks trenutnog recorda
    Dim nTacan As Integer
@@ -31,8 +31,8 @@ Public Class frmTTestB
    Dim sPoruka As String
    Dim conn As OleDbConnection
    Dim Adapter As New OleDbDataAdapter
-   Dim PathBottonOk As String = "slike\ok.png"
-   Dim PathBottonError As String = "slike\error.png"
+   Dim PathBottonOk As String = "slike/ok.png"
+   Dim PathBottonError As String = "slike/error.png"
 
    Private Sub btnZatvori_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnZatvori.Click
       conn.Close()
@@ -68,9 +68,9 @@ Public Class frmTTestB
       Catch
       End Try
       ' These are outside the Try, so the letter images load even when the database fails.
-      btnA.Image = Image.FromFile("slike\slovoA.png")
-      btnB.Image = Image.FromFile("slike\slovoB.png")
-      btnC.Image = Image.FromFile("slike\slovoC.png")
+      btnA.Image = Image.FromFile("slike/slovoA.png")
+      btnB.Image = Image.FromFile("slike/slovoB.png")
+      btnC.Image = Image.FromFile("slike/slovoC.png")
    End Sub
    Private Sub btnPrethodni_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrethodni.Click
       prikaziPrethodni()
@@ -95,9 +95,9 @@ Public Class frmTTestB
      btnA.Text = ""
      btnB.Text = ""
      btnC.Text = ""
-     btnA.Image = Image.FromFile("slike\slovoA.png")
-     btnB.Image = Image.FromFile("slike\slovoB.png")
-     btnC.Image = Image.FromFile("slike\slovoC.png")
+     btnA.Image = Image.FromFile("slike/slovoA.png")
+     btnB.Image = Image.FromFile("slike/slovoB.png")
+     btnC.Image = Image.FromFile("slike/slovoC.png")
      txtA.BackColor = Color.LightYellow
      txtB.BackColor = Color.LightYellow
      txtC.BackColor = Color.LightYellow
@@ -122,9 +122,9 @@ Public Class frmTTestB
       btnA.Text = ""
       btnB.Text = ""
       btnC.Text = ""
-      btnA.Image = Image.FromFile("slike\slovoA.png")
-      btnB.Image = Image.FromFile("slike\slovoB.png")
-      btnC.Image = Image.FromFile("slike\slovoC.png")
+      btnA.Image = Image.FromFile("slike/slovoA.png")
+      btnB.Image = Image.FromFile("slike/slovoB.png")
+      btnC.Image = Image.FromFile("slike/slovoC.png")
       txtA.BackColor = Color.LightYellow
       txtB.BackColor = Color.LightYellow
       txtC.BackColor = Color.LightYellow
@@ -133,7 +133,7 @@ Public Class frmTTestB
    Private Sub prikazisliku()
          If sviPodaci.Tables.Count > 0 Then
             If sviPodaci.Tables(0).Rows.Count > 0 Then
-               ' The picture file is slike\ + sif_slike + ".qs". It is relative to the working
+               ' The picture file is slike/ + sif_slike + ".qs". It is relative to the working
                ' directory, unlike the database path, which uses StartupPath. If loading fails,
                ' the previous picture stays.
                Dim cSlika As String = PutDoSlika & sviPodaci.Tables(0).Rows(trenutniRecord)("sif_slike").ToString & ".qs"

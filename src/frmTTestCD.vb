@@ -8,7 +8,7 @@ Public Class frmTTestCD
 
 #Region "Deklaracija"
     Const PutDoBaze As String = "L.mdb"
-    Const PutDoSlika As String = "slike\"
+    Const PutDoSlika As String = "slike/"
     Dim sviPodaci As New DataSet()
     Dim trenutniRecord As Integer = 0
 
@@ -32,8 +32,8 @@ Public Class frmTTestCD
     Dim conn As OleDbConnection
     Dim Adapter As New OleDbDataAdapter
 
-    Dim PathBottonOk As String = "slike\ok.png"
-    Dim PathBottonError As String = "slike\error.png"
+    Dim PathBottonOk As String = "slike/ok.png"
+    Dim PathBottonError As String = "slike/error.png"
 
 #End Region
 
@@ -74,9 +74,9 @@ Public Class frmTTestCD
 
         End Try
 
-        btnA.Image = Image.FromFile("slike\slovoA.png")
-        btnB.Image = Image.FromFile("slike\slovoB.png")
-        btnC.Image = Image.FromFile("slike\slovoC.png")
+        btnA.Image = Image.FromFile("slike/slovoA.png")
+        btnB.Image = Image.FromFile("slike/slovoB.png")
+        btnC.Image = Image.FromFile("slike/slovoC.png")
 
     End Sub
 #End Region
@@ -114,9 +114,9 @@ Public Class frmTTestCD
         btnB.Text = ""
         btnC.Text = ""
 
-        btnA.Image = Image.FromFile("slike\slovoA.png")
-        btnB.Image = Image.FromFile("slike\slovoB.png")
-        btnC.Image = Image.FromFile("slike\slovoC.png")
+        btnA.Image = Image.FromFile("slike/slovoA.png")
+        btnB.Image = Image.FromFile("slike/slovoB.png")
+        btnC.Image = Image.FromFile("slike/slovoC.png")
 
         txtA.BackColor = Color.LightYellow
         txtB.BackColor = Color.LightYellow
@@ -151,9 +151,9 @@ Public Class frmTTestCD
         btnB.Text = ""
         btnC.Text = ""
 
-        btnA.Image = Image.FromFile("slike\slovoA.png")
-        btnB.Image = Image.FromFile("slike\slovoB.png")
-        btnC.Image = Image.FromFile("slike\slovoC.png")
+        btnA.Image = Image.FromFile("slike/slovoA.png")
+        btnB.Image = Image.FromFile("slike/slovoB.png")
+        btnC.Image = Image.FromFile("slike/slovoC.png")
 
         txtA.BackColor = Color.LightYellow
         txtB.BackColor = Color.LightYellow

@@ -3,7 +3,7 @@ Public Class frmTTestPSP
     'Constant koja predstavlja putanju do baze koju cemo koristi za 
     'povezivanje pomocu connection stringa
     Const PutDoBaze As String = "L.mdb"
-    Const PutDoSlika As String = "slike\"
+    Const PutDoSlika As String = "slike/"
 
     'Memorisemo podatke u DataSet objekat
     Dim sviPodaci As New DataSet
@@ -66,8 +66,8 @@ Public Class frmTTestPSP
     Dim conn As OleDb.OleDbConnection
     Dim Adapter As OleDb.OleDbDataAdapter = New OleDb.OleDbDataAdapter
 
-    Dim PathBottonOk As String = "slike\ok.png"
-    Dim PathBottonError As String = "slike\error.png"
+    Dim PathBottonOk As String = "slike/ok.png"
+    Dim PathBottonError As String = "slike/error.png"
 
     Private Sub btnZatvori_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnZatvori.Click
         conn.Close()
@@ -128,9 +128,9 @@ Public Class frmTTestPSP
         End Try
 
         'Dodaju se slike botonima
-        btnA.Image = System.Drawing.Image.FromFile("slike\slovoA.png")
-        btnB.Image = System.Drawing.Image.FromFile("slike\slovoB.png")
-        btnC.Image = System.Drawing.Image.FromFile("slike\slovoC.png")
+        btnA.Image = System.Drawing.Image.FromFile("slike/slovoA.png")
+        btnB.Image = System.Drawing.Image.FromFile("slike/slovoB.png")
+        btnC.Image = System.Drawing.Image.FromFile("slike/slovoC.png")
 
 
     End Sub
@@ -172,9 +172,9 @@ Public Class frmTTestPSP
         btnB.Text = ""
         btnC.Text = ""
 
-        btnA.Image = System.Drawing.Image.FromFile("slike\slovoA.png")
-        btnB.Image = System.Drawing.Image.FromFile("slike\slovoB.png")
-        btnC.Image = System.Drawing.Image.FromFile("slike\slovoC.png")
+        btnA.Image = System.Drawing.Image.FromFile("slike/slovoA.png")
+        btnB.Image = System.Drawing.Image.FromFile("slike/slovoB.png")
+        btnC.Image = System.Drawing.Image.FromFile("slike/slovoC.png")
 
         txtA.BackColor = Color.LightYellow
         txtB.BackColor = Color.LightYellow
@@ -210,9 +210,9 @@ Public Class frmTTestPSP
         btnB.Text = ""
         btnC.Text = ""
 
-        btnA.Image = System.Drawing.Image.FromFile("slike\slovoA.png")
-        btnB.Image = System.Drawing.Image.FromFile("slike\slovoB.png")
-        btnC.Image = System.Drawing.Image.FromFile("slike\slovoC.png")
+        btnA.Image = System.Drawing.Image.FromFile("slike/slovoA.png")
+        btnB.Image = System.Drawing.Image.FromFile("slike/slovoB.png")
+        btnC.Image = System.Drawing.Image.FromFile("slike/slovoC.png")
 
         txtA.BackColor = Color.LightYellow
         txtB.BackColor = Color.LightYellow
@@ -227,7 +227,7 @@ Public Class frmTTestPSP
             If sviPodaci.Tables(0).Rows.Count > 0 Then
 
                 ' The picture is named by sif_slike with a .qs extension, for example sif_slike 12
-                ' gives "slike\12.qs".
+                ' gives "slike/12.qs".
                 Dim sPutDoSlike As String = PutDoSlika & sviPodaci.Tables(0).Rows(trenutniRecord)("sif_slike").ToString & ".qs"
 
                 Dim nUkupno As Integer = sviPodaci.Tables(0).Rows.Count

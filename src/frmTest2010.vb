@@ -3,7 +3,7 @@ Public Class frmTest2010
     ' Konstanta za putanju ka bazi podataka.
     Const PutDoBaze As String = "L.mdb"
     ' Konstanta za putanju ka slikama.
-    Const PutDoSlika As String = "slike\"
+    Const PutDoSlika As String = "slike/"
     ' DataSet sa redovima iz tabele u bazi podataka.
 
     Dim sviPodaci As New System.Data.DataSet
@@ -35,8 +35,8 @@ Public Class frmTest2010
     Dim sPoruka As String
     Private conn As System.Data.OleDb.OleDbConnection
     Dim Adapter As New OleDb.OleDbDataAdapter
-    Dim PathBottonOk As String = "slike\ok.png"
-    Dim PathBottonError As String = "slike\error.png"
+    Dim PathBottonOk As String = "slike/ok.png"
+    Dim PathBottonError As String = "slike/error.png"
 
     Private Sub btnZatvori_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnZatvori.Click
         conn.Close()
@@ -87,9 +87,9 @@ Public Class frmTest2010
 
         ' These paths are resolved against the current directory, not StartupPath. They are
         ' outside the Try, so a missing file throws from Load.
-        btnA.Image = System.Drawing.Image.FromFile("slike\slovoA.png")
-        btnB.Image = System.Drawing.Image.FromFile("slike\slovoB.png")
-        btnC.Image = System.Drawing.Image.FromFile("slike\slovoC.png")
+        btnA.Image = System.Drawing.Image.FromFile("slike/slovoA.png")
+        btnB.Image = System.Drawing.Image.FromFile("slike/slovoB.png")
+        btnC.Image = System.Drawing.Image.FromFile("slike/slovoC.png")
 
 
     End Sub
@@ -117,9 +117,9 @@ Public Class frmTest2010
         btnA.Text = ""
         btnB.Text = ""
         btnC.Text = ""
-        btnA.Image = System.Drawing.Image.FromFile("slike\slovoA.png")
-        btnB.Image = System.Drawing.Image.FromFile("slike\slovoB.png")
-        btnC.Image = System.Drawing.Image.FromFile("slike\slovoC.png")
+        btnA.Image = System.Drawing.Image.FromFile("slike/slovoA.png")
+        btnB.Image = System.Drawing.Image.FromFile("slike/slovoB.png")
+        btnC.Image = System.Drawing.Image.FromFile("slike/slovoC.png")
 
         txtA.BackColor = Color.LightYellow
         txtB.BackColor = Color.LightYellow
@@ -146,9 +146,9 @@ Public Class frmTest2010
         btnA.Text = ""
         btnB.Text = ""
         btnC.Text = ""
-        btnA.Image = System.Drawing.Image.FromFile("slike\slovoA.png")
-        btnB.Image = System.Drawing.Image.FromFile("slike\slovoB.png")
-        btnC.Image = System.Drawing.Image.FromFile("slike\slovoC.png")
+        btnA.Image = System.Drawing.Image.FromFile("slike/slovoA.png")
+        btnB.Image = System.Drawing.Image.FromFile("slike/slovoB.png")
+        btnC.Image = System.Drawing.Image.FromFile("slike/slovoC.png")
         txtA.BackColor = Color.LightYellow
         txtB.BackColor = Color.LightYellow
         txtC.BackColor = Color.LightYellow
