@@ -1,0 +1,17 @@
+Public Class StartTests
+
+    <Fact>
+    Sub TheStartRefusesTheShippedDataAndShowsTheRegistrationDialog()
+        Dim menu As New valraNo
+        Dim dialogs = WithDialogs(Sub()
+                                      Try
+                                          menu.Show()
+                                      Catch ex As ObjectDisposedException
+                                          ' Application.Exit after the dialog has closed the menu.
+                                      End Try
+                                  End Sub)
+        Assert.IsType(Of frmRegistracija)(Assert.Single(dialogs))
+        Assert.True(menu.IsDisposed)
+    End Sub
+
+End Class
