@@ -146,7 +146,7 @@ Public Class frmTTestA
                 nNegativan = sviPodaci.Tables(0).Rows(trenutniRecord)("br_bodova").ToString
                 nBrPit = sviPodaci.Tables(0).Rows(trenutniRecord)("rb_pit").ToString
                 lblBrPit.Text = sviPodaci.Tables(0).Rows(trenutniRecord)("rb_pit").ToString
-                nTacnoUkupno = nPitanja
+                nUkupno = nPitanja
                 Try
                     picSlika.Image = Image.FromFile(putanja)
                 Catch

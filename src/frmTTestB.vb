@@ -149,7 +149,7 @@ Public Class frmTTestB
                nBrPit = CInt(sviPodaci.Tables(0).Rows(trenutniRecord)("rb_pit").ToString)
                lblBrPit.Text = sviPodaci.Tables(0).Rows(trenutniRecord)("rb_pit").ToString
                ' Holds the total number of loaded rows.
-               nTacnoUkupno = nBr
+               nUkupno = nBr
                Try
                   picSlika.Image = System.Drawing.Image.FromFile(cSlika)
                Catch

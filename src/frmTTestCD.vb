@@ -188,7 +188,7 @@ Public Class frmTTestCD
                 nBrPit = CInt(sviPodaci.Tables(0).Rows(trenutniRecord)("rb_pit").ToString)
                 lblBrPit.Text = sviPodaci.Tables(0).Rows(trenutniRecord)("rb_pit").ToString
 
-                nTacnoUkupno = nBrPit1
+                nUkupno = nBrPit1
 
                 Try
                     ' A missing picture leaves the previous image in place.

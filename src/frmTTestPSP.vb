@@ -230,7 +230,7 @@ Public Class frmTTestPSP
                 ' gives "slike/12.qs".
                 Dim sPutDoSlike As String = PutDoSlika & sviPodaci.Tables(0).Rows(trenutniRecord)("sif_slike").ToString & ".qs"
 
-                Dim nUkupno As Integer = sviPodaci.Tables(0).Rows.Count
+                nUkupno = sviPodaci.Tables(0).Rows.Count
 
                 'Ispisujemo tekst pitanja i odgovora
                 txtPitanje.Text = sviPodaci.Tables(0).Rows(trenutniRecord)("pitanje").ToString

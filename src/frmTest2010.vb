@@ -173,7 +173,7 @@ Public Class frmTest2010
             nNegativan = sviPodaci.Tables(0).Rows(trenutniRecord).Item("br_bodova").ToString
             nBrPit = sviPodaci.Tables(0).Rows(trenutniRecord).Item("rb_pit").ToString
             QuestionNumberLabel.Text = sviPodaci.Tables(0).Rows(trenutniRecord).Item("rb_pit").ToString
-            nTacnoUkupno = BrPitanja
+            nUkupno = BrPitanja
             Try
                 ' Puni PictureBox.
                 picSlika.Image = System.Drawing.Image.FromFile(putanjaSlike)
