@@ -31,6 +31,11 @@ Public Class ExerciseForm
 
     End Sub
 
+    Private Sub ExerciseForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Seeds Rnd from the clock, so each start picks other fixed tests.
+        Randomize()
+    End Sub
+
     Private Sub btnVcd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CdButton.Click
 
         'DEF PROMJENLJIVIH
