@@ -42,12 +42,15 @@ Module Forms
                                    For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
                                        If before.Contains(f) OrElse seen.Contains(f) OrElse Not f.Modal Then Continue For
                                        seen.Add(f)
+                                       ' A dialog that onDialog opens in turn is left to its own caller.
+                                       timer.Stop()
                                        Try
                                            If onDialog IsNot Nothing Then onDialog(f)
                                        Catch ex As Exception
                                            If failure Is Nothing Then failure = ex
                                        End Try
                                        f.Close()
+                                       timer.Start()
                                        Exit For
                                    Next
                                End Sub
