@@ -14,4 +14,12 @@ Public Class StartTests
         Assert.True(menu.IsDisposed)
     End Sub
 
+    <Fact>
+    Sub HelpShowsItsTextAndZatvoriClosesIt()
+        Dim help = Open(Of frmHelp)()
+        Assert.StartsWith("Poštovani korisniče", Ctl(Of TextBox)(help, "txtHelp").Text)
+        Click(help, "btnZatvori")
+        Assert.False(help.Visible)
+    End Sub
+
 End Class
