@@ -78,7 +78,7 @@ Namespace Global.System.Data.OleDb
 
         ' Jet statements that SQLite does not take become their SQLite equivalents; the rest run as
         ' written.
-        Friend Shared Function Translate(ByVal sql As String, ByVal sqlite As SqliteConnection) As String()
+        Private Shared Function Translate(ByVal sql As String, ByVal sqlite As SqliteConnection) As String()
             Dim m As Match = SelectInto.Match(sql)
             If m.Success Then
                 ' A new table with the source's column definitions, then the source's rows.
