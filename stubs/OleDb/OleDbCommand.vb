@@ -10,6 +10,7 @@ Namespace Global.System.Data.OleDb
 
         Private ReadOnly commandText As String
         Private ReadOnly connection As OleDbConnection
+        Private affected As Integer
 
         Public Sub New(ByVal cmdText As String, ByVal connection As OleDbConnection)
             commandText = cmdText
@@ -53,11 +54,9 @@ Namespace Global.System.Data.OleDb
             End Try
         End Function
 
-        Private affected As Integer
-
         ' Runs the SQLite statements for the Jet one; the last statement's rows are returned.
         Private Function Run() As DataTable
-            Dim table As New DataTable
+            Dim table As DataTable = Nothing
             affected = 0
             For Each statement As String In Translate(commandText, connection.Sqlite)
                 table = New DataTable
