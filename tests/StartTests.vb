@@ -1,24 +1,22 @@
 Public Class StartTests
 
     <Fact>
-    Sub TheStartRefusesTheShippedDataAndShowsTheRegistrationDialog()
-        Dim menu As New valraNo
+    Sub TheStartRefusesTheShippedDataShowsTheRegistrationDialogAndEndsQuietly()
         Dim dialogs As List(Of Form) = Nothing
-        ' Run as the program runs its main form, on a thread of its own, so that the quit message
-        ' of Application.Exit goes to this loop and not to the other tests' dialogs.
+        Dim failure As Exception = Nothing
+        ' Run as the program starts, on a thread of its own, so that the quit message of
+        ' Application.Exit goes to this loop and not to the other tests' dialogs.
         Dim start As New Threading.Thread(Sub()
-                                              dialogs = WithDialogs(Sub()
-                                                                        Try
-                                                                            Application.Run(menu)
-                                                                        Catch ex As ObjectDisposedException
-                                                                            ' Application.Exit after the dialog has closed the menu.
-                                                                        End Try
-                                                                    End Sub)
+                                              Try
+                                                  dialogs = WithDialogs(Sub() Call New My.MyApplication().Run(New String() {}))
+                                              Catch ex As Exception
+                                                  failure = ex
+                                              End Try
                                           End Sub)
         start.Start()
         start.Join()
+        Assert.Null(failure)
         Assert.IsType(Of frmRegistracija)(Assert.Single(dialogs))
-        Assert.True(menu.IsDisposed)
     End Sub
 
     <Fact>

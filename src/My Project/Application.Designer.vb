@@ -15,5 +15,13 @@ Namespace My
         Protected Overrides Sub OnCreateMainForm()
             Me.MainForm = Global.valraNo.valraNo
         End Sub
+
+        Protected Overrides Sub OnRun()
+            Try
+                MyBase.OnRun()
+            Catch ex As ObjectDisposedException When Me.MainForm Is Nothing
+                ' The menu's Load ended the program (Application.Exit) before the menu was shown.
+            End Try
+        End Sub
     End Class
 End Namespace
