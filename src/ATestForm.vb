@@ -42,7 +42,7 @@ Public Class ATestForm
     Dim PathBottonError As String = "slike/error.png"
 
     ''' <summary>
-    ''' This closes the connection that the load leaves open after the fill.
+    ''' The load closes the connection after the fill; closing it again here does nothing.
     ''' </summary>
     Private Sub btnZatvori_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnZatvori.Click
         conn.Close()
@@ -69,8 +69,7 @@ Public Class ATestForm
             Dim dpSUMA As OleDb.OleDbCommand
             sqlSUMA = "SELECT SUM (br_bodova) FROM PITANJA"
             dpSUMA = New OleDb.OleDbCommand(sqlSUMA, conn)
-            ' If the sum or the fill fails, control drops into the empty Catch. sviPodaci then has
-            ' no table or no rows, and prikazisliku shows nothing.
+            ' If the sum or the fill fails, the Catch shows the error and closes the form.
             nSumNegativan = Int(dpSUMA.ExecuteScalar)
             conn.Close()
             conn.Open()
@@ -81,10 +80,14 @@ Public Class ATestForm
             dCommand = New OleDbCommand(sql, conn)
             Adapter.SelectCommand = dCommand
             Adapter.Fill(sviPodaci)
+            conn.Close()
             ' This shows the first row, since trenutniRecord starts at 0.
             prikazisliku()
 
-        Catch
+        Catch ex As Exception
+            conn.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "plavo L")
+            Me.Close()
         End Try
         ' These loads sit outside the Try, so a missing letter image throws out of Load.
         btnA.Image = Image.FromFile("slike/slovoA.png")
@@ -97,7 +100,7 @@ Public Class ATestForm
     End Sub
     Private Sub prikaziPrethodni()
 
-        ' On the first question the index does not move, but the reset below still runs.
+        ' On the first question the index does not move, and the question stays as it is.
         If trenutniRecord > 0 Then
             trenutniRecord -= 1
 
@@ -108,6 +111,8 @@ Public Class ATestForm
                 prikazisliku()
 
             End If
+        Else
+            Exit Sub
         End If
         txtKomentar.Visible = False
         txtZakon.Visible = False
@@ -132,7 +137,7 @@ Public Class ATestForm
     End Sub
     Private Sub btnNaredni_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNaredni.Click
 
-        ' Here the index stops at the last row. Only the reset below runs.
+        ' Here the index stops at the last row, and the question stays as it is.
         If trenutniRecord < sviPodaci.Tables(0).Rows.Count - 1 Then
             trenutniRecord += 1
             lOdgovoreno = sviPodaci.Tables(0).Rows(trenutniRecord)("odgovorio")
@@ -143,6 +148,8 @@ Public Class ATestForm
             End If
 
 
+        Else
+            Exit Sub
         End If
         txtKomentar.Visible = False
         txtZakon.Visible = False
@@ -619,7 +626,7 @@ Public Class ATestForm
         nKlikOdg = nKlikOdg + 1
 
         ' The verdict uses the same 7 percent threshold as the time-out message in satVezba_Tick.
-        If nKlikOdg > 38 Then
+        If nKlikOdg >= 38 Then
             If (nUkuNegativan / nSumNegativan * 100) > 7 Then
                 MsgBox("Tvoje znanje nije zadovoljavajuće!")
             End If

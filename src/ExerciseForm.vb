@@ -102,7 +102,10 @@ Public Class ExerciseForm
 
             conn.Close()
 
-        Catch
+        Catch ex As Exception
+            conn.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "plavo L")
+            Exit Sub
         End Try
 
         ' The test window is modal, so the menu stays blocked until it closes.
@@ -167,7 +170,10 @@ Public Class ExerciseForm
 
             conn.Close()
 
-        Catch
+        Catch ex As Exception
+            conn.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "plavo L")
+            Exit Sub
         End Try
 
         frmNo = New PracticeForm()
@@ -230,7 +236,10 @@ Public Class ExerciseForm
 
             conn.Close()
 
-        Catch
+        Catch ex As Exception
+            conn.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "plavo L")
+            Exit Sub
         End Try
 
         frmNo = New ATestForm()
@@ -291,7 +300,10 @@ Public Class ExerciseForm
 
             conn.Close()
 
-        Catch
+        Catch ex As Exception
+            conn.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "plavo L")
+            Exit Sub
         End Try
 
         frmNo = New PspTestForm()

@@ -39,7 +39,7 @@ Public Class PracticeForm
     Dim PathBottonOk As String = PutDoSlika & "ok.png"
     Dim PathBottonError As String = PutDoSlika & "error.png"
     ''' <summary>
-    ''' Closes the connection left open after the load before closing the form.
+    ''' Closes the connection before closing the form; the load has closed it after the fill.
     ''' </summary>
     Private Sub btnZatvori_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnZatvori.Click
         conn.Close()
@@ -47,8 +47,8 @@ Public Class PracticeForm
     End Sub
 
     Private Sub frmVVezbaB_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Any failure while opening the database or showing the first question is caught and
-        ' ignored. The letter images below load outside the Try.
+        ' Any failure while opening the database or showing the first question is shown, and
+        ' the form closes. The letter images below load outside the Try.
         Try
             ' otvaram bazu
             conn = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Application.StartupPath & "\" & PutDoBaze & ";" + "Jet OLEDB:Database Password=DB_PASSWORD;")
@@ -67,8 +67,8 @@ Public Class PracticeForm
             Dim sSQL As String
             Dim cmdCount As OleDbCommand
 
-            ' The connection is opened again and stays open after Fill, because Fill leaves an
-            ' open connection as it found it. btnZatvori_Click closes it.
+            ' The connection is opened again and stays open through Fill, because Fill leaves an
+            ' open connection as it found it. It is closed right after.
             conn.Open()
             sSQL = "Select * FROM PITANJA"
             cmdCount = New OleDbCommand(sSQL, conn)
@@ -77,10 +77,15 @@ Public Class PracticeForm
 
             Adapter.Fill(sviPodaci)
 
+
+            conn.Close()
+
             prikazisliku()
 
         Catch ex As Exception
-
+            conn.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "plavo L")
+            Me.Close()
         End Try
         btnA.Image = Image.FromFile(PutDoSlika & "slovoA.png")
         btnB.Image = Image.FromFile(PutDoSlika & "slovoB.png")
@@ -105,8 +110,10 @@ Public Class PracticeForm
                 prikazisliku()
             End If
 
+        Else
+            Exit Sub
         End If
-        ' This reset runs even when no move happened, such as Previous on the first row.
+        ' This reset runs only after a move; Previous on the first row changes nothing.
         ' Re-enabling btnA to btnC matters because btnCheck_Click reads a disabled button as a
         ' picked answer.
         txtKomentar.Visible = False
@@ -136,6 +143,8 @@ Public Class PracticeForm
             Else
                 prikazisliku()
             End If
+        Else
+            Exit Sub
         End If
 
         ' This is the same reset as in prikaziPrethodni. It also replaces the ok and error images
@@ -658,12 +667,12 @@ Public Class PracticeForm
                 End If
         End Select
 
-        ' nKlikOdg counts checks in this session, so nKlikOdg > 48 is first true on the 49th
-        ' check.
+        ' nKlikOdg counts checks in this session, so nKlikOdg >= 48 is first true on the 48th
+        ' check, when every question of the test has been checked.
         nKlikOdg = nKlikOdg + 1
         dProcNegativnih = (nUkuNegativan / nSumNegativan) * 100
         ' uslov za prekid testa
-        If nKlikOdg > 48 Then
+        If nKlikOdg >= 48 Then
             If dProcNegativnih > 7 Then
                 MsgBox("Tvoje znanje nije zadovoljavajuće!")          ' maximalan procenat negativnih
             End If

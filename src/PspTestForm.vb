@@ -42,7 +42,7 @@ Public Class PspTestForm
     Dim PathBottonError As String = "slike/error.png"
 
     Private Sub btnZatvori_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnZatvori.Click
-        ' Closes the connection that Load left open after Fill.
+        ' Load closed the connection after Fill; closing it again does nothing.
         conn.Close()
         Me.Close()
     End Sub
@@ -56,8 +56,8 @@ Public Class PspTestForm
         Dim dA(3000) As Integer
         Dim oA(3000) As Integer
 
-        ' Any database or picture error during loading is swallowed, so the form still opens.
-        ' prikazisliku's table and row checks then keep an empty DataSet from being read.
+        ' Any database or picture error during loading is shown, and the form closes.
+        ' prikazisliku's table and row checks keep an empty DataSet from being read.
         Try
             conn = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Application.StartupPath & "\" & PutDoBaze & ";" & "Jet OLEDB:Database Password=<database-password>;")
             conn.Open()
@@ -77,11 +77,14 @@ Public Class PspTestForm
             cmd = New OleDbCommand("Select * FROM PITANJA", conn)
 
             Adapter.SelectCommand = cmd
-            ' Fill leaves an already open connection open, so conn stays open until btnZatvori
-            ' closes it.
+            ' Fill leaves an already open connection open, so conn is closed right after.
             Adapter.Fill(sviPodaci)
+            conn.Close()
             prikazisliku()
-        Catch
+        Catch ex As Exception
+            conn.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "plavo L")
+            Me.Close()
         End Try
 
         ' These paths are relative to the current directory, not to Application.StartupPath as
@@ -97,7 +100,7 @@ Public Class PspTestForm
     End Sub
     Private Sub prikaziPrethodni()
 
-        ' Staying on the first row still resets the answer controls below.
+        ' On the first row nothing moves, and the answer controls stay as they are.
         If trenutniRecord > 0 Then
             trenutniRecord = trenutniRecord - 1
             lOdgovoreno = sviPodaci.Tables(0).Rows(trenutniRecord)("odgovorio")
@@ -106,6 +109,8 @@ Public Class PspTestForm
             Else
                 prikazisliku()
             End If
+        Else
+            Exit Sub
         End If
         ' The reset runs after prikazisliku so that every shown question starts unmarked.
         ' btnCheck_Click reads Enabled = True as "not chosen".
@@ -129,8 +134,7 @@ Public Class PspTestForm
     End Sub
 
     Private Sub btnNaredni_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNaredni.Click
-        ' The index stops at the last row. Past the end, the state below is still reset for
-        ' the current question.
+        ' The index stops at the last row. Past the end, the current question stays as it is.
         If trenutniRecord < sviPodaci.Tables(0).Rows.Count - 1 Then
             trenutniRecord = trenutniRecord + 1
 
@@ -142,6 +146,8 @@ Public Class PspTestForm
                 prikazisliku()
             End If
 
+        Else
+            Exit Sub
         End If
         ' The reset runs after prikazisliku so that every shown question starts unmarked.
         ' btnCheck_Click reads Enabled = True as "not chosen".
@@ -600,9 +606,9 @@ Public Class PspTestForm
 
         nKlikOdg += 1
 
-        ' The message appears from the 39th check onward, and only if the penalty share is
+        ' The message appears from the 38th check onward, and only if the penalty share is
         ' above 7 percent.
-        If nKlikOdg > 38 AndAlso (nUkuNegativan / nSumNegativan * 100 > 7) Then
+        If nKlikOdg >= 38 AndAlso (nUkuNegativan / nSumNegativan * 100 > 7) Then
             MsgBox("Tvoje znanje nije zadovoljavajuće!")
         End If
 

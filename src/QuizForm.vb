@@ -34,7 +34,7 @@ Public Class QuizForm
     Dim PathBottonError As String = "slike/error.png"
 
     Private Sub btnZatvori_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnZatvori.Click
-        ' Fill leaves the connection open because it was already open, so it is closed here.
+        ' Load closed the connection after Fill; closing it again does nothing.
         conn.Close()
         Me.Close()
     End Sub
@@ -49,7 +49,7 @@ Public Class QuizForm
             Dim strSqlNeg As String = ("SELECT SUM (br_bodova) FROM PITANJA")
             Dim cmdNeg As OleDbCommand = New OleDbCommand(strSqlNeg, conn)
             ' This sum of br_bodova over all questions is the denominator for every percentage.
-            ' Any exception in this block skips the fill and the first display without a message.
+            ' Any exception in this block skips the fill and the first display; the Catch shows it.
             nSumNegativan = Int(cmdNeg.ExecuteScalar())
             conn.Close()
 
@@ -57,8 +57,12 @@ Public Class QuizForm
             cmd = New OleDbCommand("Select * FROM PITANJA", conn)
             Adapter.SelectCommand = cmd 'kada se popuni cmd popuni se i SelectCommand
             Adapter.Fill(sviPodaci)
+            conn.Close()
             Call prikazisliku()
-        Catch
+        Catch ex As Exception
+            conn.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "plavo L")
+            Me.Close()
         End Try
         'Image for button
         btnA.Image = Image.FromFile("slike/slovoA.png")
@@ -82,9 +86,11 @@ Public Class QuizForm
                 Call prikazisliku()
             End If
 
+        Else
+            Exit Sub
         End If
-        ' This reset runs even when the index is already at the first row, so clicking at the
-        ' boundary still clears the answer display.
+        ' This reset runs only after a move, so clicking at the boundary leaves the answer
+        ' display as it is.
         txtKomentar.Visible = False
         txtZakon.Visible = False
         'Enable na dugme
@@ -111,7 +117,7 @@ Public Class QuizForm
     End Sub
 
     Private Sub btnNaredni_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNaredni.Click
-        ' The index stops at the last row, and the reset below still runs.
+        ' The index stops at the last row, and the reset below runs only after a move.
         If trenutniRecord < sviPodaci.Tables(0).Rows.Count - 1 Then
             trenutniRecord += 1
             lOdgovoreno = sviPodaci.Tables(0).Rows(trenutniRecord)("odgovorio")
@@ -123,6 +129,8 @@ Public Class QuizForm
                 Call prikazisliku()
             End If
 
+        Else
+            Exit Sub
         End If
         txtKomentar.Visible = False
         txtZakon.Visible = False
@@ -414,9 +422,9 @@ Public Class QuizForm
         End Select
 
         nKlikOdg += 1
-        ' This fires on the 11th check and on every check after it, because nKlikOdg is never
+        ' This fires on the 10th check and on every check after it, because nKlikOdg is never
         ' reset.
-        If nKlikOdg > 10 Then
+        If nKlikOdg >= 10 Then
             Dim dProcentNegativnih As Double
             dProcentNegativnih = nUkuNegativan / nSumNegativan * 100
             If dProcentNegativnih > 7 Then ' Ako u testu ima vise od 7% negativnih

@@ -84,11 +84,13 @@ Public Class frmTBrojA
 
             conn.Close()
 
-        Catch
+        Catch ex As Exception
+            conn.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "plavo L")
+            Exit Sub
         End Try
-        ' An exception at any step is caught by the empty Catch, and the remaining commands and
-        ' conn.Close are skipped. Execution then continues here, so frmTTestA opens with Pitanja
-        ' in whatever state the last successful command left it.
+        ' An exception at any step skips the remaining commands; the Catch closes the connection,
+        ' shows the error and leaves, so frmTTestA opens only on a fully rebuilt Pitanja.
         Dim myTTestA As New frmTTestA
         ' ShowDialog is modal, so this form waits until the test window closes. Each click builds
         ' a new frmTTestA.
@@ -132,7 +134,10 @@ Public Class frmTBrojA
 
             conn.Close()
 
-        Catch
+        Catch ex As Exception
+            conn.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "plavo L")
+            Exit Sub
         End Try
         Dim myTTestA As New frmTTestA
         myTTestA.ShowDialog()
@@ -175,7 +180,10 @@ Public Class frmTBrojA
 
             conn.Close()
 
-        Catch
+        Catch ex As Exception
+            conn.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "plavo L")
+            Exit Sub
         End Try
         Dim myTTestA As New frmTTestA
         myTTestA.ShowDialog()
@@ -218,7 +226,10 @@ Public Class frmTBrojA
 
             conn.Close()
 
-        Catch
+        Catch ex As Exception
+            conn.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "plavo L")
+            Exit Sub
         End Try
         Dim myTTestA As New frmTTestA
         myTTestA.ShowDialog()
@@ -261,7 +272,10 @@ Public Class frmTBrojA
 
             conn.Close()
 
-        Catch
+        Catch ex As Exception
+            conn.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "plavo L")
+            Exit Sub
         End Try
         Dim myTTestA As New frmTTestA
         myTTestA.ShowDialog()
@@ -304,7 +318,10 @@ Public Class frmTBrojA
 
             conn.Close()
 
-        Catch
+        Catch ex As Exception
+            conn.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "plavo L")
+            Exit Sub
         End Try
         Dim myTTestA As New frmTTestA
         myTTestA.ShowDialog()
@@ -347,7 +364,10 @@ Public Class frmTBrojA
 
             conn.Close()
 
-        Catch
+        Catch ex As Exception
+            conn.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "plavo L")
+            Exit Sub
         End Try
         Dim myTTestA As New frmTTestA
         myTTestA.ShowDialog()
@@ -391,7 +411,10 @@ Public Class frmTBrojA
 
             conn.Close()
 
-        Catch
+        Catch ex As Exception
+            conn.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "plavo L")
+            Exit Sub
         End Try
         Dim myTTestA As New frmTTestA
         myTTestA.ShowDialog()

@@ -99,10 +99,13 @@ Public Class frmTBrojB
             ' arrive.
             cmdpitanje2.ExecuteReader()
             conn.Close()
-        Catch
+        Catch ex As Exception
+            conn.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "plavo L")
+            Exit Sub
         End Try
-        ' This runs after the Try block. The test window therefore opens whether or not every
-        ' rebuild step above completed.
+        ' This runs after the Try block. The Catch leaves the handler, so the test window opens
+        ' only when every rebuild step above completed.
         form1 = New frmTTestB
         ' ShowDialog blocks until the test window closes, so this screen stays behind it for the
         ' whole test.
@@ -155,7 +158,10 @@ Public Class frmTBrojB
             cmdpitanje4.ExecuteScalar()
             cmdpitanje2.ExecuteReader()
             conn.Close()
-        Catch
+        Catch ex As Exception
+            conn.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "plavo L")
+            Exit Sub
         End Try
         form1 = New frmTTestB
         form1.ShowDialog()
@@ -207,7 +213,10 @@ Public Class frmTBrojB
             cmdpitanje4.ExecuteScalar()
             cmdpitanje2.ExecuteReader()
             conn.Close()
-        Catch
+        Catch ex As Exception
+            conn.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "plavo L")
+            Exit Sub
         End Try
         form1 = New frmTTestB
         form1.ShowDialog()
@@ -259,7 +268,10 @@ Public Class frmTBrojB
             cmdpitanje4.ExecuteScalar()
             cmdpitanje2.ExecuteReader()
             conn.Close()
-        Catch
+        Catch ex As Exception
+            conn.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "plavo L")
+            Exit Sub
         End Try
         form1 = New frmTTestB
         form1.ShowDialog()
@@ -311,7 +323,10 @@ Public Class frmTBrojB
             cmdpitanje4.ExecuteScalar()
             cmdpitanje2.ExecuteReader()
             conn.Close()
-        Catch
+        Catch ex As Exception
+            conn.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "plavo L")
+            Exit Sub
         End Try
         form1 = New frmTTestB
         form1.ShowDialog()
@@ -363,7 +378,10 @@ Public Class frmTBrojB
             cmdpitanje4.ExecuteScalar()
             cmdpitanje2.ExecuteReader()
             conn.Close()
-        Catch
+        Catch ex As Exception
+            conn.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "plavo L")
+            Exit Sub
         End Try
         form1 = New frmTTestB
         form1.ShowDialog()
@@ -415,7 +433,10 @@ Public Class frmTBrojB
             cmdpitanje4.ExecuteScalar()
             cmdpitanje2.ExecuteReader()
             conn.Close()
-        Catch
+        Catch ex As Exception
+            conn.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "plavo L")
+            Exit Sub
         End Try
         form1 = New frmTTestB
         form1.ShowDialog()
@@ -467,7 +488,10 @@ Public Class frmTBrojB
             cmdpitanje4.ExecuteScalar()
             cmdpitanje2.ExecuteReader()
             conn.Close()
-        Catch
+        Catch ex As Exception
+            conn.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "plavo L")
+            Exit Sub
         End Try
         form1 = New frmTTestB
         form1.ShowDialog()
@@ -519,7 +543,10 @@ Public Class frmTBrojB
             cmdpitanje4.ExecuteScalar()
             cmdpitanje2.ExecuteReader()
             conn.Close()
-        Catch
+        Catch ex As Exception
+            conn.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "plavo L")
+            Exit Sub
         End Try
         form1 = New frmTTestB
         form1.ShowDialog()
@@ -571,7 +598,10 @@ Public Class frmTBrojB
             cmdpitanje4.ExecuteScalar()
             cmdpitanje2.ExecuteReader()
             conn.Close()
-        Catch
+        Catch ex As Exception
+            conn.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "plavo L")
+            Exit Sub
         End Try
         form1 = New frmTTestB
         form1.ShowDialog()
@@ -623,7 +653,10 @@ Public Class frmTBrojB
             cmdpitanje4.ExecuteScalar()
             cmdpitanje2.ExecuteReader()
             conn.Close()
-        Catch
+        Catch ex As Exception
+            conn.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "plavo L")
+            Exit Sub
         End Try
         form1 = New frmTTestB
         form1.ShowDialog()
@@ -675,7 +708,10 @@ Public Class frmTBrojB
             cmdpitanje4.ExecuteScalar()
             cmdpitanje2.ExecuteReader()
             conn.Close()
-        Catch
+        Catch ex As Exception
+            conn.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "plavo L")
+            Exit Sub
         End Try
         form1 = New frmTTestB
         form1.ShowDialog()
@@ -727,7 +763,10 @@ Public Class frmTBrojB
             cmdpitanje4.ExecuteScalar()
             cmdpitanje2.ExecuteReader()
             conn.Close()
-        Catch
+        Catch ex As Exception
+            conn.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "plavo L")
+            Exit Sub
         End Try
         form1 = New frmTTestB
         form1.ShowDialog()
@@ -779,7 +818,10 @@ Public Class frmTBrojB
             cmdpitanje4.ExecuteScalar()
             cmdpitanje2.ExecuteReader()
             conn.Close()
-        Catch
+        Catch ex As Exception
+            conn.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "plavo L")
+            Exit Sub
         End Try
         form1 = New frmTTestB
         form1.ShowDialog()
@@ -831,7 +873,10 @@ Public Class frmTBrojB
             cmdpitanje4.ExecuteScalar()
             cmdpitanje2.ExecuteReader()
             conn.Close()
-        Catch
+        Catch ex As Exception
+            conn.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "plavo L")
+            Exit Sub
         End Try
         form1 = New frmTTestB
         form1.ShowDialog()
@@ -883,7 +928,10 @@ Public Class frmTBrojB
             cmdpitanje4.ExecuteScalar()
             cmdpitanje2.ExecuteReader()
             conn.Close()
-        Catch
+        Catch ex As Exception
+            conn.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "plavo L")
+            Exit Sub
         End Try
         form1 = New frmTTestB
         form1.ShowDialog()
@@ -935,7 +983,10 @@ Public Class frmTBrojB
             cmdpitanje4.ExecuteScalar()
             cmdpitanje2.ExecuteReader()
             conn.Close()
-        Catch
+        Catch ex As Exception
+            conn.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "plavo L")
+            Exit Sub
         End Try
         form1 = New frmTTestB
         form1.ShowDialog()
@@ -987,7 +1038,10 @@ Public Class frmTBrojB
             cmdpitanje4.ExecuteScalar()
             cmdpitanje2.ExecuteReader()
             conn.Close()
-        Catch
+        Catch ex As Exception
+            conn.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "plavo L")
+            Exit Sub
         End Try
         form1 = New frmTTestB
         form1.ShowDialog()
@@ -1039,7 +1093,10 @@ Public Class frmTBrojB
             cmdpitanje4.ExecuteScalar()
             cmdpitanje2.ExecuteReader()
             conn.Close()
-        Catch
+        Catch ex As Exception
+            conn.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "plavo L")
+            Exit Sub
         End Try
         form1 = New frmTTestB
         form1.ShowDialog()
@@ -1091,7 +1148,10 @@ Public Class frmTBrojB
             cmdpitanje4.ExecuteScalar()
             cmdpitanje2.ExecuteReader()
             conn.Close()
-        Catch
+        Catch ex As Exception
+            conn.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "plavo L")
+            Exit Sub
         End Try
         form1 = New frmTTestB
         form1.ShowDialog()
@@ -1143,7 +1203,10 @@ Public Class frmTBrojB
             cmdpitanje4.ExecuteScalar()
             cmdpitanje2.ExecuteReader()
             conn.Close()
-        Catch
+        Catch ex As Exception
+            conn.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "plavo L")
+            Exit Sub
         End Try
         form1 = New frmTTestB
         form1.ShowDialog()
@@ -1195,7 +1258,10 @@ Public Class frmTBrojB
             cmdpitanje4.ExecuteScalar()
             cmdpitanje2.ExecuteReader()
             conn.Close()
-        Catch
+        Catch ex As Exception
+            conn.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "plavo L")
+            Exit Sub
         End Try
         form1 = New frmTTestB
         form1.ShowDialog()
@@ -1247,7 +1313,10 @@ Public Class frmTBrojB
             cmdpitanje4.ExecuteScalar()
             cmdpitanje2.ExecuteReader()
             conn.Close()
-        Catch
+        Catch ex As Exception
+            conn.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "plavo L")
+            Exit Sub
         End Try
         form1 = New frmTTestB
         form1.ShowDialog()
@@ -1299,7 +1368,10 @@ Public Class frmTBrojB
             cmdpitanje4.ExecuteScalar()
             cmdpitanje2.ExecuteReader()
             conn.Close()
-        Catch
+        Catch ex As Exception
+            conn.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "plavo L")
+            Exit Sub
         End Try
         form1 = New frmTTestB
         form1.ShowDialog()

@@ -75,9 +75,12 @@ Public Class frmTBrojC
             cmd3.ExecuteReader()
             conn.Close()
         Catch ex As Exception
+            conn.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "plavo L")
+            Exit Sub
         End Try
-        ' This line is reached after a full rebuild and also after any exception caught above, so
-        ' the form opens on whatever Pitanja holds at that point.
+        ' This line is reached only after a full rebuild; an exception caught above shows the
+        ' error and leaves the handler.
         Dim frm As New frmTTestCD
         ' ShowDialog blocks this handler until the test form closes.
         frm.ShowDialog()
@@ -118,6 +121,9 @@ Public Class frmTBrojC
             cmd3.ExecuteReader()
             conn.Close()
         Catch ex As Exception
+            conn.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "plavo L")
+            Exit Sub
         End Try
         Dim frm As New frmTTestCD
         frm.ShowDialog()
@@ -158,6 +164,9 @@ Public Class frmTBrojC
             cmd3.ExecuteReader()
             conn.Close()
         Catch ex As Exception
+            conn.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "plavo L")
+            Exit Sub
         End Try
         Dim frm As New frmTTestCD
         frm.ShowDialog()
@@ -198,6 +207,9 @@ Public Class frmTBrojC
             cmd3.ExecuteReader()
             conn.Close()
         Catch ex As Exception
+            conn.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "plavo L")
+            Exit Sub
         End Try
         Dim frm As New frmTTestCD
         frm.ShowDialog()
@@ -245,6 +257,9 @@ Public Class frmTBrojC
             cmd3.ExecuteReader()
             conn.Close()
         Catch ex As Exception
+            conn.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "plavo L")
+            Exit Sub
         End Try
         Dim frm As New frmTTestCD
         frm.ShowDialog()
@@ -285,6 +300,9 @@ Public Class frmTBrojC
             cmd3.ExecuteReader()
             conn.Close()
         Catch ex As Exception
+            conn.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "plavo L")
+            Exit Sub
         End Try
         Dim frm As New frmTTestCD
         frm.ShowDialog()
@@ -325,6 +343,9 @@ Public Class frmTBrojC
             cmd3.ExecuteReader()
             conn.Close()
         Catch ex As Exception
+            conn.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "plavo L")
+            Exit Sub
         End Try
         Dim frm As New frmTTestCD
         frm.ShowDialog()
@@ -365,6 +386,9 @@ Public Class frmTBrojC
             cmd3.ExecuteReader()
             conn.Close()
         Catch ex As Exception
+            conn.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "plavo L")
+            Exit Sub
         End Try
         Dim frm As New frmTTestCD
         frm.ShowDialog()
@@ -405,6 +429,9 @@ Public Class frmTBrojC
             cmd3.ExecuteReader()
             conn.Close()
         Catch ex As Exception
+            conn.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "plavo L")
+            Exit Sub
         End Try
         Dim frm As New frmTTestCD
         frm.ShowDialog()
@@ -446,6 +473,9 @@ Public Class frmTBrojC
             cmd3.ExecuteReader()
             conn.Close()
         Catch ex As Exception
+            conn.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "plavo L")
+            Exit Sub
         End Try
         Dim frm As New frmTTestCD
         frm.ShowDialog()

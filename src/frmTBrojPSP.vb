@@ -96,6 +96,9 @@ Partial Public Class frmTBrojPSP
 
             conn.Close()
         Catch ex As Exception
+            conn.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "plavo L")
+            Exit Sub
         End Try
         'OTVARANJE FORME ZA TEST
 
@@ -161,6 +164,9 @@ Partial Public Class frmTBrojPSP
 
             conn.Close()
         Catch ex As Exception
+            conn.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "plavo L")
+            Exit Sub
         End Try
         'OTVARANJE FORME ZA TEST
 
@@ -226,6 +232,9 @@ Partial Public Class frmTBrojPSP
 
             conn.Close()
         Catch ex As Exception
+            conn.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "plavo L")
+            Exit Sub
         End Try
         'OTVARANJE FORME ZA TEST
 
@@ -291,6 +300,9 @@ Partial Public Class frmTBrojPSP
 
             conn.Close()
         Catch ex As Exception
+            conn.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "plavo L")
+            Exit Sub
         End Try
         'OTVARANJE FORME ZA TEST
 

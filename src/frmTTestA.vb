@@ -61,12 +61,15 @@ Public Class frmTTestA
             conn.Open()
             Dim vCmd As New OleDbCommand("Select * FROM PITANJA", conn)
             Adapter.SelectCommand = vCmd
-            ' The empty Catch swallows any failure in this block. The form then opens with no
-            ' questions, and prikazisliku shows nothing because it checks Tables.Count first.
+            ' The Catch shows any failure in this block and closes the form, which has no
+            ' questions then.
             Adapter.Fill(sviPodaci)
+            conn.Close()
             prikazisliku()
         Catch ex As Exception
-
+            conn.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "plavo L")
+            Me.Close()
         End Try
         ' These paths, outside the Try, resolve against the current directory rather than
         ' StartupPath.
@@ -87,6 +90,8 @@ Public Class frmTTestA
             Else
                 prikazisliku()
             End If
+        Else
+            Exit Sub
         End If
         ' Selections are not kept per question. Each navigation clears the marks, re-enables the
         ' letters and restores the yellow backgrounds.
@@ -114,6 +119,8 @@ Public Class frmTTestA
             Else
                 prikazisliku()
             End If
+        Else
+            Exit Sub
         End If
         btnA.Enabled = True
         btnB.Enabled = True
@@ -132,8 +139,8 @@ Public Class frmTTestA
     Private Sub prikazisliku()
         If sviPodaci.Tables.Count > 0 Then
             If sviPodaci.Tables(0).Rows.Count > 0 Then
-                ' If the picture file fails to load, the empty Catch keeps the previous question's
-                ' picture on screen.
+                ' If the picture file fails to load, the Catch clears the picture, so the previous
+                ' question's picture does not stay on screen.
                 Dim putanja As String = PutDoSlika & sviPodaci.Tables(0).Rows(trenutniRecord)("sif_slike").ToString & ".qs"
                 Dim nPitanja As Integer = sviPodaci.Tables(0).Rows.Count
                 txtPitanje.Text = sviPodaci.Tables(0).Rows(trenutniRecord)("pitanje").ToString
@@ -150,6 +157,7 @@ Public Class frmTTestA
                 Try
                     picSlika.Image = Image.FromFile(putanja)
                 Catch
+                    picSlika.Image = Nothing
                 End Try
                 If txtC.Text = "" Then
                     btnC.Visible = False
@@ -179,10 +187,10 @@ Public Class frmTTestA
 
     Private Sub satVezba_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClassTimer.Tick
         counter = counter + 1
-        ' The timer fires every 1000 ms, and 90 ticks make one displayed unit. For example, 180
-        ' ticks show "2 min.". The timeout is reached once counter is 8190 or more.
-        ClassTimeLabel.Text = Int(counter / 90) & " min."
-        If Int(counter / 90) > 90 Then
+        ' The timer fires every 1000 ms, and 60 ticks make one displayed minute. For example, 120
+        ' ticks show "2 min.". The timeout is reached once counter is 5460 or more.
+        ClassTimeLabel.Text = Int(counter / 60) & " min."
+        If Int(counter / 60) > 90 Then
             ' The reset comes before the modal box, so ticks that keep arriving while it is open
             ' do not trigger the timeout again.
             counter = 0
@@ -305,9 +313,9 @@ Public Class frmTTestA
         btnB.Enabled = False
         btnC.Enabled = False
         nKlikOdg = nKlikOdg + 1
-        ' The failing warning starts from the 39th check and repeats on every later check while
+        ' The failing warning starts from the 38th check and repeats on every later check while
         ' penalties exceed 7 percent.
-        If nKlikOdg > 38 Then
+        If nKlikOdg >= 38 Then
             If (nUkuNegativan / nSumNegativan) * 100 > 7 Then
                 MsgBox("Tvoje znanje nije zadovoljavajuće!")
             End If

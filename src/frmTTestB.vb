@@ -61,11 +61,15 @@ Public Class frmTTestB
          Dim cmd As OleDbCommand = New OleDbCommand("Select * FROM PITANJA", conn)
          Adapter.SelectCommand = cmd
          Adapter.Fill(sviPodaci)
+         conn.Close()
 
          ' trenutniRecord is 0 here, so the first row is shown.
          prikazisliku()
 
-      Catch
+      Catch ex As Exception
+         conn.Close()
+         MsgBox(ex.Message, MsgBoxStyle.Critical, "plavo L")
+         Me.Close()
       End Try
       ' These are outside the Try, so the letter images load even when the database fails.
       btnA.Image = Image.FromFile("slike/slovoA.png")
@@ -86,9 +90,11 @@ Public Class frmTTestB
         Else
            prikazisliku()
         End If
+     Else
+        Exit Sub
      End If
 
-     ' Marks reset on every click, even when already at the first question.
+     ' Marks reset on every move; at the first question nothing changes.
      btnA.Enabled = True
      btnB.Enabled = True
      btnC.Enabled = True
@@ -114,6 +120,8 @@ Public Class frmTTestB
          Else
             prikazisliku()
          End If
+      Else
+         Exit Sub
       End If
 
       btnA.Enabled = True
@@ -135,7 +143,7 @@ Public Class frmTTestB
             If sviPodaci.Tables(0).Rows.Count > 0 Then
                ' The picture file is slike/ + sif_slike + ".qs". It is relative to the working
                ' directory, unlike the database path, which uses StartupPath. If loading fails,
-               ' the previous picture stays.
+               ' the picture is cleared.
                Dim cSlika As String = PutDoSlika & sviPodaci.Tables(0).Rows(trenutniRecord)("sif_slike").ToString & ".qs"
                Dim nBr As Integer = sviPodaci.Tables(0).Rows.Count
                txtPitanje.Text = (sviPodaci.Tables(0).Rows(trenutniRecord)("pitanje").ToString)
@@ -153,6 +161,7 @@ Public Class frmTTestB
                Try
                   picSlika.Image = System.Drawing.Image.FromFile(cSlika)
                Catch
+                   picSlika.Image = Nothing
                End Try
 
                'prikazi slobodno C
@@ -187,10 +196,10 @@ Public Class frmTTestB
 
    Private Sub satVezba_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SatVezba.Tick
       counter += 1
-      lblSatVezba.Text = CStr(Int(counter / 90)) & " min."
-      ' Counter grows by one per tick (interval 1000 ms), so this fires once Int(counter / 90)
-      ' reaches 91, i.e. at counter 8190.
-      If Int(counter / 90) > 90 Then
+      lblSatVezba.Text = CStr(Int(counter / 60)) & " min."
+      ' Counter grows by one per tick (interval 1000 ms), so this fires once Int(counter / 60)
+      ' reaches 91, i.e. at counter 5460.
+      If Int(counter / 60) > 90 Then
 
          counter = 0
 
@@ -318,8 +327,8 @@ Public Class frmTTestB
       btnC.Enabled = False
       nKlikOdg = nKlikOdg + 1
 
-      ' Counts every check, so the warning appears only after more than 48 checked questions.
-      If nKlikOdg > 48 Then
+      ' Counts every check, so the warning appears once all 48 questions are checked.
+      If nKlikOdg >= 48 Then
          If ((nUkuNegativan / nSumNegativan) * 100) > 7 Then
             MsgBox("Tvoje znanje nije zadovoljavajuće!")
          End If

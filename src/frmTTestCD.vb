@@ -61,17 +61,20 @@ Public Class frmTTestCD
             nSumNegativan = CInt(Int(cmd.ExecuteScalar()))
             conn.Close()
 
-            ' Fill keeps the connection open because it was opened here; btnZatvori closes it.
+            ' Fill keeps the connection open because it was opened here, so it is closed after.
             conn.Open()
             myCmd = New OleDbCommand("Select * FROM PITANJA", conn)
             Adapter.SelectCommand = myCmd
             Adapter.Fill(sviPodaci)
+            conn.Close()
 
 
             prikazisliku()
 
-        Catch
-
+        Catch ex As Exception
+            conn.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "plavo L")
+            Me.Close()
         End Try
 
         btnA.Image = Image.FromFile("slike/slovoA.png")
@@ -103,6 +106,8 @@ Public Class frmTTestCD
 
             End If
 
+        Else
+            Exit Sub
         End If
 
         ' The Enabled state of an answer button doubles as "picked", and btnCheck reads it.
@@ -141,6 +146,8 @@ Public Class frmTTestCD
                 'ispuni polja slike odgovora
                 prikazisliku()
             End If
+        Else
+            Exit Sub
         End If
 
         btnA.Enabled = True
@@ -194,6 +201,7 @@ Public Class frmTTestCD
                     ' A missing picture leaves the previous image in place.
                     picSlika.Image = Image.FromFile(putDoSlike)
                 Catch
+                    picSlika.Image = Nothing
                 End Try
 
                 If txtC.Text = "" Then
@@ -354,9 +362,9 @@ Public Class frmTTestCD
 
         nKlikOdg = nKlikOdg + 1
 
-        ' The warning starts only from the 11th checked question, so early mistakes do not trigger
+        ' The warning starts only from the 10th checked question, so early mistakes do not trigger
         ' it.
-        If nKlikOdg > 10 Then
+        If nKlikOdg >= 10 Then
             If ((nUkuNegativan / nSumNegativan) * 100) > 7 Then
                 MsgBox("Tvoje znanje nije zadovoljavajuće!")
             End If

@@ -88,7 +88,7 @@ Public Class frmTTestPSP
 
         Dim nOdgovarajuci(3000) As Integer
 
-        ' Any failure while loading is swallowed and the form opens with whatever was filled.
+        ' Any failure while loading is shown, and the form closes.
         ' prikazisliku checks the table and row counts before reading.
         Try
             'Kreiramo konekciju sa bazom
@@ -120,11 +120,15 @@ Public Class frmTTestPSP
 
             'Popunjavanje podataka u dataset
             Adapter.Fill(sviPodaci)
+            conn.Close()
 
 
             prikazisliku()
 
-        Catch
+        Catch ex As Exception
+            conn.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "plavo L")
+            Me.Close()
         End Try
 
         'Dodaju se slike botonima
@@ -160,6 +164,8 @@ Public Class frmTTestPSP
 
             End If
 
+        Else
+            Exit Sub
         End If
 
         ' The reset comes after prikazisliku and changes only Enabled, Text, Image and colour, so
@@ -200,6 +206,8 @@ Public Class frmTTestPSP
 
             End If
 
+        Else
+            Exit Sub
         End If
 
         btnA.Enabled = True
@@ -255,11 +263,11 @@ Public Class frmTTestPSP
                 'Ova e zatoa sto foto ke se vcituva i mozebi nevalidna slika ke se vcitila
                 'eroare ke ja ima
                 Try
-                    ' If the file cannot be loaded, the previous question's picture stays on
-                    ' screen.
+                    ' If the file cannot be loaded, the picture is cleared instead of keeping the
+                    ' previous question's.
                     picSlika.Image = System.Drawing.Image.FromFile(sPutDoSlike)
                 Catch
-
+                    picSlika.Image = Nothing
                 End Try
 
                 ' A question with an empty third answer shows only options A and B.
@@ -297,12 +305,12 @@ Public Class frmTTestPSP
 
         counter += 1
 
-        ' Int rounds down, so for example 180 ticks shows "2 min.".
-        lblSatVezba.Text = Int(counter / 90) & " min."
+        ' Int rounds down, so for example 120 ticks shows "2 min.".
+        lblSatVezba.Text = Int(counter / 60) & " min."
 
-        ' The timer fires every 1000 ms, so this ends the test once counter reaches 91 * 90 = 8190
-        ' ticks, because Int(8189 / 90) is still 90.
-        If Int(counter / 90) > 90 Then
+        ' The timer fires every 1000 ms, so this ends the test once counter reaches 91 * 60 = 5460
+        ' ticks, because Int(5459 / 60) is still 90.
+        If Int(counter / 60) > 90 Then
 
             counter = 0
 
@@ -483,9 +491,9 @@ Public Class frmTTestPSP
 
         nKlikOdg += 1
 
-        ' The warning waits until more than 38 questions have been checked, then repeats after
+        ' The warning waits until 38 questions have been checked, then repeats after
         ' every later check while the share stays above 7 percent.
-        If nKlikOdg > 38 AndAlso (nUkuNegativan / nSumNegativan) * 100 > 7 Then
+        If nKlikOdg >= 38 AndAlso (nUkuNegativan / nSumNegativan) * 100 > 7 Then
             MsgBox("Tvoje znanje nije zadovoljavajuće!")
 
         End If

@@ -64,10 +64,13 @@ Public Class frmTest2
             objCmd6.ExecuteReader()
             conn.Close()
 
-        Catch
+        Catch ex As Exception
+            conn.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "plavo L")
+            Exit Sub
         End Try
 
-        ' Opens whether or not the rebuild succeeded, since the Catch above ignores every error.
+        ' Opens only when the rebuild succeeded, since the Catch above shows the error and leaves.
         Dim frm As New frmTest2010
         frm.ShowDialog()
 

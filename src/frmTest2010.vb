@@ -78,11 +78,14 @@ Public Class frmTest2010
             Adapter.SelectCommand = sqlCmd1
             ' trenutniRecord indexes the rows of Tables(0) in the order the query returns them.
             Adapter.Fill(sviPodaci)
+            conn.Close()
 
             prikazisliku()
 
         Catch ex As Exception
-
+            conn.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "plavo L")
+            Me.Close()
         End Try
 
         ' These paths are resolved against the current directory, not StartupPath. They are
@@ -108,9 +111,11 @@ Public Class frmTest2010
                 prikazisliku()
             End If
 
+        Else
+            Exit Sub
         End If
-        ' These resets also run when the index did not move, so pressing Prethodni on the first
-        ' record still clears any marks.
+        ' These resets run only when the index moved, so pressing Prethodni on the first record
+        ' leaves the marks as they are.
         btnA.Enabled = True
         btnB.Enabled = True
         btnC.Enabled = True
@@ -139,6 +144,8 @@ Public Class frmTest2010
                 prikazisliku()
             End If
 
+        Else
+            Exit Sub
         End If
         btnA.Enabled = True
         btnB.Enabled = True
@@ -179,6 +186,7 @@ Public Class frmTest2010
                 picSlika.Image = System.Drawing.Image.FromFile(putanjaSlike)
 
             Catch ex As Exception
+                picSlika.Image = Nothing
             End Try
 
             ' A question with an empty third answer hides panel C.
@@ -217,11 +225,11 @@ Public Class frmTest2010
     ''' </summary>
     Private Sub satVezba_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ElapsedTimer.Tick
         counter += 1
-        ' The counter rises once per 1000 ms tick and the label shows it divided by 90, so 180
+        ' The counter rises once per 1000 ms tick and the label shows it divided by 60, so 120
         ' ticks display as "2 min.".
-        ElapsedTimeLabel.Text = Int(counter / 90) & " min."
-        ' The session ends once the whole quotient reaches 91, that is, at 8190 ticks.
-        If Int(counter / 90) > 90 Then
+        ElapsedTimeLabel.Text = Int(counter / 60) & " min."
+        ' The session ends once the whole quotient reaches 91, that is, at 5460 ticks.
+        If Int(counter / 60) > 90 Then
             ' The timer keeps ticking while the modal message box is open, so the counter is reset
             ' first to keep further ticks from re-entering this branch.
             counter = 0
@@ -353,8 +361,8 @@ Public Class frmTest2010
         btnB.Enabled = False
         btnC.Enabled = False
         nKlikOdg += 1
-        ' The message appears from the 49th check onward, once on each further check.
-        If (nKlikOdg > 48) Then
+        ' The message appears from the 48th check onward, once on each further check.
+        If (nKlikOdg >= 48) Then
 
             If (nUkuNegativan / nSumNegativan) * 100 > 7 Then
                 MsgBox("Tvoje znanje nije zadovoljavajuće!")

@@ -57,6 +57,10 @@ Public Class TestRunTests
                 Pick(f, rows(0), True)
                 Assert.Equal(1, If(exam, CInt(Field(f, "nCount")), CInt(Ctl(Of Label)(f, "lblCount").Text)))
 
+                ' Previous on the first question moves nothing and leaves the checked question shut.
+                Click(f, "btnPrethodni")
+                Assert.False(Ctl(Of Button)(f, "btnA").Enabled)
+
                 ' A wrong pick adds that question's points to the negative ones.
                 Click(f, "btnNaredni")
                 Assert.Equal("2", number.Text)
@@ -80,6 +84,65 @@ Public Class TestRunTests
     End Sub
 
     <Theory>
+    <InlineData("ExerciseForm", "CdButton", 10)>
+    <InlineData("ExerciseForm", "BButton", 48)>
+    <InlineData("ExerciseForm", "btnVa", 38)>
+    <InlineData("ExerciseForm", "btnVpsp", 38)>
+    <InlineData("frmTest", "btnTpsp,Button2", 38)>
+    <InlineData("frmTest", "btnTa,Button3", 38)>
+    <InlineData("frmTest", "btnTb,Button4", 48)>
+    <InlineData("frmTest", "btnTcd,Button5", 10)>
+    <InlineData("frmTest2", "btnStart", 48)>
+    Sub CheckingTheLastQuestionOfAFullTestGivesTheVerdict(ByVal menuName As String, ByVal buttons As String, ByVal size As Integer)
+        RunTest(menuName, buttons,
+            Sub(f)
+                ' As if all other questions of a full test were checked already.
+                SetField(f, "nKlikOdg", size - 1)
+                Dim verdict = WithDialogs(Sub() Pick(f, Pitanja()(0), False))
+                Assert.Equal("Tvoje znanje nije zadovoljavajuće!", CStr(Field(Assert.Single(verdict), "msgbox_text")))
+            End Sub)
+    End Sub
+
+    ' Runs action with L.mdb out of the way.
+    Private Shared Sub WithoutTheDatabase(ByVal action As Action)
+        Dim data = IO.Path.Combine(Application.StartupPath, "L.mdb")
+        IO.File.Move(data, data & ".away")
+        Try
+            action()
+        Finally
+            IO.File.Move(data & ".away", data)
+        End Try
+    End Sub
+
+    <Theory>
+    <InlineData("ExerciseForm", "CdButton")>
+    <InlineData("frmTest", "btnTpsp,Button2")>
+    <InlineData("frmTest", "btnTa,Button3")>
+    <InlineData("frmTest", "btnTb,Button4")>
+    <InlineData("frmTest", "btnTcd,Button5")>
+    <InlineData("frmTest2", "btnStart")>
+    Sub APickThatCannotRebuildItsTestSaysSoAndOpensNoTest(ByVal menuName As String, ByVal buttons As String)
+        WithoutTheDatabase(Sub() RunTest(menuName, buttons, Sub(f) Assert.Equal("plavo L", f.Text)))
+    End Sub
+
+    <Theory>
+    <InlineData("QuizForm")>
+    <InlineData("PracticeForm")>
+    <InlineData("ATestForm")>
+    <InlineData("PspTestForm")>
+    <InlineData("frmTTestPSP")>
+    <InlineData("frmTTestA")>
+    <InlineData("frmTTestB")>
+    <InlineData("frmTTestCD")>
+    <InlineData("frmTest2010")>
+    Sub ATestWithoutItsDataSaysSo(ByVal formName As String)
+        Dim test = DirectCast(Activator.CreateInstance(GetType(valraNo).Assembly.GetType("valraNo." & formName)), Form)
+        Dim dialogs As List(Of Form) = Nothing
+        WithoutTheDatabase(Sub() dialogs = WithDialogs(Sub() test.ShowDialog()))
+        Assert.Contains(dialogs, Function(d) d.Text = "plavo L")
+    End Sub
+
+    <Theory>
     <InlineData("frmTest", "btnTpsp,Button1")>
     <InlineData("frmTest", "btnTa,Button1")>
     <InlineData("frmTest", "btnTb,Button1")>
@@ -89,6 +152,10 @@ Public Class TestRunTests
         RunTest(menuName, buttons,
             Sub(f)
                 Dim total = Pitanja().Count
+                Dim clock = Ctl(Of Label)(f, If(TypeOf f Is frmTTestA, "ClassTimeLabel", If(TypeOf f Is frmTest2010, "ElapsedTimeLabel", "lblSatVezba")))
+                SetField(f, "counter", 119)
+                Raise(f, "satVezba_Tick")
+                Assert.Equal("2 min.", clock.Text)
                 SetField(f, "counter", 100000)
                 Dim message = WithDialogs(Sub() Raise(f, "satVezba_Tick"))
                 Assert.Contains("Rješeno: 0 / " & total, CStr(Field(Assert.Single(message), "msgbox_text")))
