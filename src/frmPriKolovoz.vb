@@ -36,9 +36,11 @@ Public Class frmPriKolovoz
 
             adapter.SelectCommand = Komanda
             adapter.Fill(Me.sviPodaci)
+            oledbcon.Close()
             prikazisliku() 'nova funkcija kojom postavljamo sliku
-        Catch
-
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "plavo L")
+            Me.Close()
         End Try
     End Sub
     Private Sub btnPrev_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrev.Click

@@ -34,8 +34,11 @@ Public Class frmPriOstalo
             Dim naredba As New OleDbCommand("Select * FROM OZNAKE WHERE grp_pit=3 OR grp_pit=9", vez)
             ad.SelectCommand = naredba
             ad.Fill(sviPodaci)
+            vez.Close()
             prikazisliku()
-        Catch
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "plavo L")
+            Me.Close()
         End Try
     End Sub
     '-------------------------------------------------------------------

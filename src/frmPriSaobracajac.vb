@@ -28,9 +28,12 @@ Public Class frmPriSaobracajac
             dataAdapter.SelectCommand = command
             'Sada, izvršavanje komande i dodavanje u DataSet
             dataAdapter.Fill(sviPodaci)
+            connection.Close()
             prikazisliku()
-        Catch
-            ' Any failure here leaves the controls blank.
+        Catch ex As Exception
+            ' Any failure here is shown, and the window closes.
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "plavo L")
+            Me.Close()
             Return
         End Try
     End Sub

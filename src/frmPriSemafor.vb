@@ -24,8 +24,11 @@ Public Class frmPriSemafor
             Dim command As New OleDbCommand("Select * FROM OZNAKE WHERE grp_pit = 5", connection)
             dataAdapter.SelectCommand = command
             dataAdapter.Fill(sviPodaci)
+            connection.Close()
             prikazisliku()
-        Catch
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "plavo L")
+            Me.Close()
             Return
         End Try
     End Sub

@@ -26,9 +26,12 @@ Public Class frmPriZDopunski
             Dim cmd As New OleDbCommand("Select * FROM ZNAKOVI WHERE kat_zna = 4", cn)
             da.SelectCommand = cmd
             da.Fill(sviPodaci)
+            cn.Close()
             ' Runs after Fill so the first sign appears as soon as the window opens.
             prikazisliku()
-        Catch
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "plavo L")
+            Me.Close()
         End Try
     End Sub
 

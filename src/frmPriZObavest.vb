@@ -26,9 +26,12 @@ Public Class frmPriZObavest
             Dim cmd As New OleDbCommand("Select * FROM ZNAKOVI WHERE kat_zna = 3", cn)
             da.SelectCommand = cmd
             da.Fill(sviPodaci)
+            cn.Close()
             ' Comes after Fill so the window opens on the first sign.
             prikazisliku()
-        Catch
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "plavo L")
+            Me.Close()
         End Try
     End Sub
 

@@ -38,10 +38,13 @@ Public Class frmPriZZabrane
 
             da.Fill(sviPodaci)
 
+            oleCnn.Close()
+
             ' prikaži slike
             prikazisliku()
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "plavo L")
+            Me.Close()
         End Try
 
     End Sub

@@ -21,11 +21,13 @@ Public Class frmPriZakon2
         intPosition = rtfBox2.Find(SearchText.Text, 0, TipPretrage)
         If intPosition = -1 Then
             MsgBox("Ne postoji traženo!")
+            Me.ResumeLayout()
             Exit Sub
         End If
         rtfBox2.Select(intPosition, SearchText.Text.Length)
         btnNext.Enabled = True
         rtfBox2.ScrollToCaret()
+        Me.ResumeLayout()
     End Sub
     Public Function SetSearchMode() As RichTextBoxFinds
         Dim Ret As RichTextBoxFinds

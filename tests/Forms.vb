@@ -65,6 +65,17 @@ Module Forms
         Return seen
     End Function
 
+    ' Runs action with L.mdb out of the way.
+    Sub WithoutTheDatabase(ByVal action As Action)
+        Dim data = IO.Path.Combine(Application.StartupPath, "L.mdb")
+        IO.File.Move(data, data & ".away")
+        Try
+            action()
+        Finally
+            IO.File.Move(data & ".away", data)
+        End Try
+    End Sub
+
     ' Shows form as the menu would, without blocking, and returns it.
     Function Open(Of T As {Form, New})() As T
         Dim f As New T

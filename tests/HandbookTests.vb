@@ -40,6 +40,16 @@ Public Class HandbookTests
                         End Sub)
     End Sub
 
+    <Fact>
+    Sub ASignBrowserWithoutItsDataSaysSo()
+        Dim menu = Open(Of frmPrirucnik)()
+        Try
+            WithoutTheDatabase(Sub() Assert.Contains(WithDialogs(Sub() Click(menu, "btnZObavesti")), Function(d) d.Text = "plavo L"))
+        Finally
+            menu.Close()
+        End Try
+    End Sub
+
     <Theory>
     <InlineData("btnPrva", "1", "txtPomoc")>
     <InlineData("btnUredjaji", "2", "txtUredjaj")>

@@ -4,6 +4,8 @@ Public Class StartTests
     Sub TheStartRefusesTheShippedDataShowsTheRegistrationDialogAndEndsQuietly()
         Dim dialogs As List(Of Form) = Nothing
         Dim failure As Exception = Nothing
+        ' Started from another folder, the program works in its own, where its pictures are.
+        IO.Directory.SetCurrentDirectory(IO.Path.GetTempPath())
         ' Run as the program starts, on a thread of its own, so that the quit message of
         ' Application.Exit goes to this loop and not to the other tests' dialogs.
         Dim start As New Threading.Thread(Sub()
@@ -17,6 +19,7 @@ Public Class StartTests
         start.Join()
         Assert.Null(failure)
         Assert.IsType(Of frmRegistracija)(Assert.Single(dialogs))
+        Assert.Equal(Application.StartupPath, IO.Directory.GetCurrentDirectory())
     End Sub
 
     <Fact>

@@ -103,17 +103,6 @@ Public Class TestRunTests
             End Sub)
     End Sub
 
-    ' Runs action with L.mdb out of the way.
-    Private Shared Sub WithoutTheDatabase(ByVal action As Action)
-        Dim data = IO.Path.Combine(Application.StartupPath, "L.mdb")
-        IO.File.Move(data, data & ".away")
-        Try
-            action()
-        Finally
-            IO.File.Move(data & ".away", data)
-        End Try
-    End Sub
-
     <Theory>
     <InlineData("ExerciseForm", "CdButton")>
     <InlineData("frmTest", "btnTpsp,Button2")>

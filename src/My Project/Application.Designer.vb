@@ -13,6 +13,9 @@ Namespace My
 
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
         Protected Overrides Sub OnCreateMainForm()
+            ' The forms read their pictures from slike/ below the current folder, which is the
+            ' program's own folder however it was started.
+            Global.System.IO.Directory.SetCurrentDirectory(Global.System.Windows.Forms.Application.StartupPath)
             Me.MainForm = Global.valraNo.valraNo
         End Sub
 
