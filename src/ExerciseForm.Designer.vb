@@ -16,10 +16,10 @@ Partial Class ExerciseForm
 
     Friend WithEvents btnVpsp As System.Windows.Forms.Button
     Friend WithEvents btnVa As System.Windows.Forms.Button
-    Friend WithEvents BButton As System.Windows.Forms.Button
-    Friend WithEvents CdButton As System.Windows.Forms.Button
+    Friend WithEvents btnVb As System.Windows.Forms.Button
+    Friend WithEvents btnVcd As System.Windows.Forms.Button
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
-    Friend WithEvents EndButton As System.Windows.Forms.Button
+    Friend WithEvents btnVkraj As System.Windows.Forms.Button
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
@@ -28,9 +28,9 @@ Partial Class ExerciseForm
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(ExerciseForm))
         Me.btnVpsp = New System.Windows.Forms.Button
         Me.btnVa = New System.Windows.Forms.Button
-        Me.BButton = New System.Windows.Forms.Button
-        Me.CdButton = New System.Windows.Forms.Button
-        Me.EndButton = New System.Windows.Forms.Button
+        Me.btnVb = New System.Windows.Forms.Button
+        Me.btnVcd = New System.Windows.Forms.Button
+        Me.btnVkraj = New System.Windows.Forms.Button
         Me.GroupBox1 = New System.Windows.Forms.GroupBox
         Me.GroupBox1.SuspendLayout()
         Me.SuspendLayout()
@@ -61,52 +61,52 @@ Partial Class ExerciseForm
         Me.btnVa.Text = "&A"
         Me.btnVa.UseVisualStyleBackColor = False
         '
-        'BButton
+        'btnVb
         '
-        Me.BButton.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.BButton.BackColor = System.Drawing.SystemColors.Highlight
-        Me.BButton.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.BButton.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.BButton.Location = New System.Drawing.Point(19, 148)
-        Me.BButton.Name = "BButton"
-        Me.BButton.Size = New System.Drawing.Size(230, 57)
-        Me.BButton.TabIndex = 2
-        Me.BButton.Text = "&B"
-        Me.BButton.UseVisualStyleBackColor = False
+        Me.btnVb.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.btnVb.BackColor = System.Drawing.SystemColors.Highlight
+        Me.btnVb.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnVb.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnVb.Location = New System.Drawing.Point(19, 148)
+        Me.btnVb.Name = "btnVb"
+        Me.btnVb.Size = New System.Drawing.Size(230, 57)
+        Me.btnVb.TabIndex = 2
+        Me.btnVb.Text = "&B"
+        Me.btnVb.UseVisualStyleBackColor = False
         '
-        'CdButton
+        'btnVcd
         '
-        Me.CdButton.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.CdButton.BackColor = System.Drawing.SystemColors.Highlight
-        Me.CdButton.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.CdButton.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CdButton.Location = New System.Drawing.Point(19, 212)
-        Me.CdButton.Name = "CdButton"
-        Me.CdButton.Size = New System.Drawing.Size(230, 57)
-        Me.CdButton.TabIndex = 3
-        Me.CdButton.Text = "&C-D"
-        Me.CdButton.UseVisualStyleBackColor = False
+        Me.btnVcd.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.btnVcd.BackColor = System.Drawing.SystemColors.Highlight
+        Me.btnVcd.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnVcd.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnVcd.Location = New System.Drawing.Point(19, 212)
+        Me.btnVcd.Name = "btnVcd"
+        Me.btnVcd.Size = New System.Drawing.Size(230, 57)
+        Me.btnVcd.TabIndex = 3
+        Me.btnVcd.Text = "&C-D"
+        Me.btnVcd.UseVisualStyleBackColor = False
         '
-        'EndButton
+        'btnVkraj
         '
-        Me.EndButton.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.EndButton.BackColor = System.Drawing.SystemColors.Highlight
-        Me.EndButton.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.EndButton.DialogResult = System.Windows.Forms.DialogResult.Cancel
-        Me.EndButton.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.EndButton.Location = New System.Drawing.Point(19, 292)
-        Me.EndButton.Name = "EndButton"
-        Me.EndButton.Size = New System.Drawing.Size(230, 57)
-        Me.EndButton.TabIndex = 4
-        Me.EndButton.Text = "&Kraj"
-        Me.EndButton.UseVisualStyleBackColor = False
+        Me.btnVkraj.Anchor = CType((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.btnVkraj.BackColor = System.Drawing.SystemColors.Highlight
+        Me.btnVkraj.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnVkraj.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.btnVkraj.Font = New System.Drawing.Font("Arial", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnVkraj.Location = New System.Drawing.Point(19, 292)
+        Me.btnVkraj.Name = "btnVkraj"
+        Me.btnVkraj.Size = New System.Drawing.Size(230, 57)
+        Me.btnVkraj.TabIndex = 4
+        Me.btnVkraj.Text = "&Kraj"
+        Me.btnVkraj.UseVisualStyleBackColor = False
         '
         'GroupBox1
         '
         Me.GroupBox1.BackColor = System.Drawing.Color.SkyBlue
-        Me.GroupBox1.Controls.Add(Me.EndButton)
-        Me.GroupBox1.Controls.Add(Me.CdButton)
-        Me.GroupBox1.Controls.Add(Me.BButton)
+        Me.GroupBox1.Controls.Add(Me.btnVkraj)
+        Me.GroupBox1.Controls.Add(Me.btnVcd)
+        Me.GroupBox1.Controls.Add(Me.btnVb)
         Me.GroupBox1.Controls.Add(Me.btnVa)
         Me.GroupBox1.Controls.Add(Me.btnVpsp)
         Me.GroupBox1.Location = New System.Drawing.Point(287, 124)
@@ -120,7 +120,7 @@ Partial Class ExerciseForm
         '
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
         Me.BackColor = System.Drawing.Color.LightSkyBlue
-        Me.CancelButton = Me.EndButton
+        Me.CancelButton = Me.btnVkraj
         Me.ClientSize = New System.Drawing.Size(842, 616)
         Me.Controls.Add(Me.GroupBox1)
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)

@@ -23,9 +23,9 @@ Public Class ExerciseForm
 
 
     ''' <summary>
-    ''' Pressing Escape also runs this, because EndButton is the form's CancelButton.
+    ''' Pressing Escape also runs this, because btnVkraj is the form's CancelButton.
     ''' </summary>
-    Private Sub btnVkraj_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EndButton.Click
+    Private Sub btnVkraj_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnVkraj.Click
         Me.Close()
 
 
@@ -36,7 +36,7 @@ Public Class ExerciseForm
         Randomize()
     End Sub
 
-    Private Sub btnVcd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CdButton.Click
+    Private Sub btnVcd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnVcd.Click
 
         'DEF PROMJENLJIVIH
         Dim BrojTesta As Integer
@@ -114,7 +114,7 @@ Public Class ExerciseForm
 
     End Sub
 
-    Private Sub btnVb_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BButton.Click
+    Private Sub btnVb_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnVb.Click
 
         'DEF PROMJENLJIVIH
         Dim BrojTesta As Integer

@@ -32,8 +32,8 @@ Public Class TestRunTests
     End Sub
 
     <Theory>
-    <InlineData("ExerciseForm", "CdButton", False)>
-    <InlineData("ExerciseForm", "BButton", False)>
+    <InlineData("ExerciseForm", "btnVcd", False)>
+    <InlineData("ExerciseForm", "btnVb", False)>
     <InlineData("ExerciseForm", "btnVa", False)>
     <InlineData("ExerciseForm", "btnVpsp", False)>
     <InlineData("frmTest", "btnTpsp,Button2", True)>
@@ -84,8 +84,8 @@ Public Class TestRunTests
     End Sub
 
     <Theory>
-    <InlineData("ExerciseForm", "CdButton", 10)>
-    <InlineData("ExerciseForm", "BButton", 48)>
+    <InlineData("ExerciseForm", "btnVcd", 10)>
+    <InlineData("ExerciseForm", "btnVb", 48)>
     <InlineData("ExerciseForm", "btnVa", 38)>
     <InlineData("ExerciseForm", "btnVpsp", 38)>
     <InlineData("frmTest", "btnTpsp,Button2", 38)>
@@ -104,7 +104,7 @@ Public Class TestRunTests
     End Sub
 
     <Theory>
-    <InlineData("ExerciseForm", "CdButton")>
+    <InlineData("ExerciseForm", "btnVcd")>
     <InlineData("frmTest", "btnTpsp,Button2")>
     <InlineData("frmTest", "btnTa,Button3")>
     <InlineData("frmTest", "btnTb,Button4")>
