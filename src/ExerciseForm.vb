@@ -41,7 +41,7 @@ Public Class ExerciseForm
         'DEF PROMJENLJIVIH
         Dim BrojTesta As Integer
 
-        Dim CitANEMBDO, DropCT As String
+        Dim strADDCOLUMN, strADDKEY As String
 
 
         Dim frmNo As QuizForm
@@ -61,32 +61,32 @@ Public Class ExerciseForm
             Dim strDEL As String
 
 
-            Dim DropCT2, CitSTRI, SELECTstruk As String
+            Dim strDROP, strINSERT, SELECTstruk As String
 
             strDEL = "DELETE * FROM PITANJA"
-            DropCT2 = "DROP TABLE Pitanja"
+            strDROP = "DROP TABLE Pitanja"
 
             ' This recreates Pitanja with the column layout of PitanjaStrukt.
             SELECTstruk = "SELECT PitanjaStrukt.* INTO Pitanja FROM PitanjaStrukt"
 
             ' Adding the COUNTER column before the insert gives each copied question an automatic
             ' number in rb_pit. The primary key on the next line needs this column to exist first.
-            CitANEMBDO = "ALTER TABLE Pitanja ADD COLUMN rb_pit COUNTER"
-            DropCT = "ALTER TABLE Pitanja ADD PRIMARY KEY (rb_pit)"
+            strADDCOLUMN = "ALTER TABLE Pitanja ADD COLUMN rb_pit COUNTER"
+            strADDKEY = "ALTER TABLE Pitanja ADD PRIMARY KEY (rb_pit)"
 
             ' This copies from testovi only the questions whose sif_pit is listed in NovaFiks
             ' under the chosen test number. nBrojTesta is an Integer, so only digits go into the
             ' SQL text.
-            CitSTRI = "INSERT INTO Pitanja ( sif_pit, pitanje, odgovora, odgovorb, odgovorc, komentar, zakon, sif_slike, br_bodova, odgovorioa, odgovoriob, odgovorioc)SELECT sif_pit, pitanje, odgovora, odgovorb, odgovorc, komentar, zakon, sif_slike, br_bodova, odgovorioa, odgovoriob, odgovorioc  FROM(testovi)WHERE sif_pit IN (SELECT sif_pit FROM NovaFiks WHERE rb_fiksne=" & nBrojTesta & ")"
+            strINSERT = "INSERT INTO Pitanja ( sif_pit, pitanje, odgovora, odgovorb, odgovorc, komentar, zakon, sif_slike, br_bodova, odgovorioa, odgovoriob, odgovorioc)SELECT sif_pit, pitanje, odgovora, odgovorb, odgovorc, komentar, zakon, sif_slike, br_bodova, odgovorioa, odgovoriob, odgovorioc  FROM(testovi)WHERE sif_pit IN (SELECT sif_pit FROM NovaFiks WHERE rb_fiksne=" & nBrojTesta & ")"
 
 
 
             Dim CMDdel As New OleDbCommand(strDEL, conn)
-            Dim CMDdel2 As New OleDbCommand(DropCT2, conn)
-            Dim SELEC As New OleDbCommand(SELECTstruk, conn)
-            Dim AnemBdo As New OleDbCommand(CitANEMBDO, conn)
-            Dim DodAEMBR As New OleDbCommand(DropCT, conn)
-            Dim HaSTRI As New OleDbCommand(CitSTRI, conn)
+            Dim CMDdrop As New OleDbCommand(strDROP, conn)
+            Dim CMDselect As New OleDbCommand(SELECTstruk, conn)
+            Dim CMDaddColumn As New OleDbCommand(strADDCOLUMN, conn)
+            Dim CMDaddKey As New OleDbCommand(strADDKEY, conn)
+            Dim CMDinsert As New OleDbCommand(strINSERT, conn)
 
 
             ' These steps must run in this order: empty, drop, recreate, add the numbering column,
@@ -94,11 +94,11 @@ Public Class ExerciseForm
             CMDdel.ExecuteNonQuery()
             ' The drop has to succeed before the SELECT INTO, because SELECT INTO fails when
             ' Pitanja already exists.
-            CMDdel2.ExecuteNonQuery()
-            SELEC.ExecuteReader()
-            AnemBdo.ExecuteScalar()
-            DodAEMBR.ExecuteScalar()
-            HaSTRI.ExecuteReader()
+            CMDdrop.ExecuteNonQuery()
+            CMDselect.ExecuteReader()
+            CMDaddColumn.ExecuteScalar()
+            CMDaddKey.ExecuteScalar()
+            CMDinsert.ExecuteReader()
 
             conn.Close()
 
@@ -119,7 +119,7 @@ Public Class ExerciseForm
         'DEF PROMJENLJIVIH
         Dim BrojTesta As Integer
 
-        Dim CitANEMBDO, DropCT As String
+        Dim strADDCOLUMN, strADDKEY As String
 
 
         Dim frmNo As PracticeForm
@@ -139,34 +139,34 @@ Public Class ExerciseForm
             Dim strDEL As String
 
 
-            Dim DropCT2, CitSTRI, SELECTstruk As String
+            Dim strDROP, strINSERT, SELECTstruk As String
 
             strDEL = "DELETE * FROM PITANJA"
-            DropCT2 = "DROP TABLE Pitanja"
+            strDROP = "DROP TABLE Pitanja"
 
             SELECTstruk = "SELECT PitanjaStrukt.* INTO Pitanja FROM PitanjaStrukt"
 
-            CitANEMBDO = "ALTER TABLE Pitanja ADD COLUMN rb_pit COUNTER"
-            DropCT = "ALTER TABLE Pitanja ADD PRIMARY KEY (rb_pit)"
+            strADDCOLUMN = "ALTER TABLE Pitanja ADD COLUMN rb_pit COUNTER"
+            strADDKEY = "ALTER TABLE Pitanja ADD PRIMARY KEY (rb_pit)"
 
-            CitSTRI = "INSERT INTO Pitanja ( sif_pit, pitanje, odgovora, odgovorb, odgovorc, komentar, zakon, sif_slike, br_bodova, odgovorioa, odgovoriob, odgovorioc)SELECT sif_pit, pitanje, odgovora, odgovorb, odgovorc, komentar, zakon, sif_slike, br_bodova, odgovorioa, odgovoriob, odgovorioc  FROM(testovi)WHERE sif_pit IN (SELECT sif_pit FROM NovaFiks WHERE rb_fiksne=" & nBrojTesta & ")"
+            strINSERT = "INSERT INTO Pitanja ( sif_pit, pitanje, odgovora, odgovorb, odgovorc, komentar, zakon, sif_slike, br_bodova, odgovorioa, odgovoriob, odgovorioc)SELECT sif_pit, pitanje, odgovora, odgovorb, odgovorc, komentar, zakon, sif_slike, br_bodova, odgovorioa, odgovoriob, odgovorioc  FROM(testovi)WHERE sif_pit IN (SELECT sif_pit FROM NovaFiks WHERE rb_fiksne=" & nBrojTesta & ")"
 
 
 
             Dim CMDdel As New OleDbCommand(strDEL, conn)
-            Dim CMDdel2 As New OleDbCommand(DropCT2, conn)
-            Dim SELEC As New OleDbCommand(SELECTstruk, conn)
-            Dim AnemBdo As New OleDbCommand(CitANEMBDO, conn)
-            Dim DodAEMBR As New OleDbCommand(DropCT, conn)
-            Dim HaSTRI As New OleDbCommand(CitSTRI, conn)
+            Dim CMDdrop As New OleDbCommand(strDROP, conn)
+            Dim CMDselect As New OleDbCommand(SELECTstruk, conn)
+            Dim CMDaddColumn As New OleDbCommand(strADDCOLUMN, conn)
+            Dim CMDaddKey As New OleDbCommand(strADDKEY, conn)
+            Dim CMDinsert As New OleDbCommand(strINSERT, conn)
 
 
             CMDdel.ExecuteNonQuery()
-            CMDdel2.ExecuteNonQuery()
-            SELEC.ExecuteReader()
-            AnemBdo.ExecuteScalar()
-            DodAEMBR.ExecuteScalar()
-            HaSTRI.ExecuteReader()
+            CMDdrop.ExecuteNonQuery()
+            CMDselect.ExecuteReader()
+            CMDaddColumn.ExecuteScalar()
+            CMDaddKey.ExecuteScalar()
+            CMDinsert.ExecuteReader()
 
             conn.Close()
 
@@ -185,7 +185,7 @@ Public Class ExerciseForm
         'DEF PROMJENLJIVIH
         Dim BrojTesta As Integer
 
-        Dim CitANEMBDO, DropCT As String
+        Dim strADDCOLUMN, strADDKEY As String
 
 
         Dim frmNo As ATestForm
@@ -205,34 +205,34 @@ Public Class ExerciseForm
             Dim strDEL As String
 
 
-            Dim DropCT2, CitSTRI, SELECTstruk As String
+            Dim strDROP, strINSERT, SELECTstruk As String
 
             strDEL = "DELETE * FROM PITANJA"
-            DropCT2 = "DROP TABLE Pitanja"
+            strDROP = "DROP TABLE Pitanja"
 
             SELECTstruk = "SELECT PitanjaStrukt.* INTO Pitanja FROM PitanjaStrukt"
 
-            CitANEMBDO = "ALTER TABLE Pitanja ADD COLUMN rb_pit COUNTER"
-            DropCT = "ALTER TABLE Pitanja ADD PRIMARY KEY (rb_pit)"
+            strADDCOLUMN = "ALTER TABLE Pitanja ADD COLUMN rb_pit COUNTER"
+            strADDKEY = "ALTER TABLE Pitanja ADD PRIMARY KEY (rb_pit)"
 
-            CitSTRI = "INSERT INTO Pitanja ( sif_pit, pitanje, odgovora, odgovorb, odgovorc, komentar, zakon, sif_slike, br_bodova, odgovorioa, odgovoriob, odgovorioc)SELECT sif_pit, pitanje, odgovora, odgovorb, odgovorc, komentar, zakon, sif_slike, br_bodova, odgovorioa, odgovoriob, odgovorioc  FROM(testovi)WHERE sif_pit IN (SELECT sif_pit FROM NovaFiks WHERE rb_fiksne=" & nBrojTesta & ")"
+            strINSERT = "INSERT INTO Pitanja ( sif_pit, pitanje, odgovora, odgovorb, odgovorc, komentar, zakon, sif_slike, br_bodova, odgovorioa, odgovoriob, odgovorioc)SELECT sif_pit, pitanje, odgovora, odgovorb, odgovorc, komentar, zakon, sif_slike, br_bodova, odgovorioa, odgovoriob, odgovorioc  FROM(testovi)WHERE sif_pit IN (SELECT sif_pit FROM NovaFiks WHERE rb_fiksne=" & nBrojTesta & ")"
 
 
 
             Dim CMDdel As New OleDbCommand(strDEL, conn)
-            Dim CMDdel2 As New OleDbCommand(DropCT2, conn)
-            Dim SELEC As New OleDbCommand(SELECTstruk, conn)
-            Dim AnemBdo As New OleDbCommand(CitANEMBDO, conn)
-            Dim DodAEMBR As New OleDbCommand(DropCT, conn)
-            Dim HaSTRI As New OleDbCommand(CitSTRI, conn)
+            Dim CMDdrop As New OleDbCommand(strDROP, conn)
+            Dim CMDselect As New OleDbCommand(SELECTstruk, conn)
+            Dim CMDaddColumn As New OleDbCommand(strADDCOLUMN, conn)
+            Dim CMDaddKey As New OleDbCommand(strADDKEY, conn)
+            Dim CMDinsert As New OleDbCommand(strINSERT, conn)
 
 
             CMDdel.ExecuteNonQuery()
-            CMDdel2.ExecuteNonQuery()
-            SELEC.ExecuteReader()
-            AnemBdo.ExecuteScalar()
-            DodAEMBR.ExecuteScalar()
-            HaSTRI.ExecuteReader()
+            CMDdrop.ExecuteNonQuery()
+            CMDselect.ExecuteReader()
+            CMDaddColumn.ExecuteScalar()
+            CMDaddKey.ExecuteScalar()
+            CMDinsert.ExecuteReader()
 
             conn.Close()
 
@@ -250,7 +250,7 @@ Public Class ExerciseForm
         'DEF PROMJENLJIVIH
         Dim BrojTesta As Integer
 
-        Dim CitANEMBDO, DropCT As String
+        Dim strADDCOLUMN, strADDKEY As String
 
 
         Dim frmNo As PspTestForm
@@ -269,34 +269,34 @@ Public Class ExerciseForm
             Dim strDEL As String
 
 
-            Dim DropCT2, CitSTRI, SELECTstruk As String
+            Dim strDROP, strINSERT, SELECTstruk As String
 
             strDEL = "DELETE * FROM PITANJA"
-            DropCT2 = "DROP TABLE Pitanja"
+            strDROP = "DROP TABLE Pitanja"
 
             SELECTstruk = "SELECT PitanjaStrukt.* INTO Pitanja FROM PitanjaStrukt"
 
-            CitANEMBDO = "ALTER TABLE Pitanja ADD COLUMN rb_pit COUNTER"
-            DropCT = "ALTER TABLE Pitanja ADD PRIMARY KEY (rb_pit)"
+            strADDCOLUMN = "ALTER TABLE Pitanja ADD COLUMN rb_pit COUNTER"
+            strADDKEY = "ALTER TABLE Pitanja ADD PRIMARY KEY (rb_pit)"
 
-            CitSTRI = "INSERT INTO Pitanja ( sif_pit, pitanje, odgovora, odgovorb, odgovorc, komentar, zakon, sif_slike, br_bodova, odgovorioa, odgovoriob, odgovorioc)SELECT sif_pit, pitanje, odgovora, odgovorb, odgovorc, komentar, zakon, sif_slike, br_bodova, odgovorioa, odgovoriob, odgovorioc  FROM(testovi)WHERE sif_pit IN (SELECT sif_pit FROM NovaFiks WHERE rb_fiksne=" & nBrojTesta & ")"
+            strINSERT = "INSERT INTO Pitanja ( sif_pit, pitanje, odgovora, odgovorb, odgovorc, komentar, zakon, sif_slike, br_bodova, odgovorioa, odgovoriob, odgovorioc)SELECT sif_pit, pitanje, odgovora, odgovorb, odgovorc, komentar, zakon, sif_slike, br_bodova, odgovorioa, odgovoriob, odgovorioc  FROM(testovi)WHERE sif_pit IN (SELECT sif_pit FROM NovaFiks WHERE rb_fiksne=" & nBrojTesta & ")"
 
 
 
             Dim CMDdel As New OleDbCommand(strDEL, conn)
-            Dim CMDdel2 As New OleDbCommand(DropCT2, conn)
-            Dim SELEC As New OleDbCommand(SELECTstruk, conn)
-            Dim AnemBdo As New OleDbCommand(CitANEMBDO, conn)
-            Dim DodAEMBR As New OleDbCommand(DropCT, conn)
-            Dim HaSTRI As New OleDbCommand(CitSTRI, conn)
+            Dim CMDdrop As New OleDbCommand(strDROP, conn)
+            Dim CMDselect As New OleDbCommand(SELECTstruk, conn)
+            Dim CMDaddColumn As New OleDbCommand(strADDCOLUMN, conn)
+            Dim CMDaddKey As New OleDbCommand(strADDKEY, conn)
+            Dim CMDinsert As New OleDbCommand(strINSERT, conn)
 
 
             CMDdel.ExecuteNonQuery()
-            CMDdel2.ExecuteNonQuery()
-            SELEC.ExecuteReader()
-            AnemBdo.ExecuteScalar()
-            DodAEMBR.ExecuteScalar()
-            HaSTRI.ExecuteReader()
+            CMDdrop.ExecuteNonQuery()
+            CMDselect.ExecuteReader()
+            CMDaddColumn.ExecuteScalar()
+            CMDaddKey.ExecuteScalar()
+            CMDinsert.ExecuteReader()
 
             conn.Close()
 
