@@ -32,9 +32,9 @@ Partial Class frmTTestA
     Friend WithEvents btnZatvori As System.Windows.Forms.Button
     Friend WithEvents btnPrethodni As System.Windows.Forms.Button
     Friend WithEvents btnNaredni As System.Windows.Forms.Button
-    Friend WithEvents ClassTimeLabel As System.Windows.Forms.Label
+    Friend WithEvents lblSatVezba As System.Windows.Forms.Label
     Friend WithEvents Panel8 As System.Windows.Forms.Panel
-    Friend WithEvents ClassTimer As System.Windows.Forms.Timer
+    Friend WithEvents SatVezba As System.Windows.Forms.Timer
 
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
@@ -68,10 +68,10 @@ Partial Class frmTTestA
         Me.btnZatvori = New System.Windows.Forms.Button
         Me.btnPrethodni = New System.Windows.Forms.Button
         Me.btnNaredni = New System.Windows.Forms.Button
-        Me.ClassTimeLabel = New System.Windows.Forms.Label
+        Me.lblSatVezba = New System.Windows.Forms.Label
         Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
         Me.Panel8 = New System.Windows.Forms.Panel
-        Me.ClassTimer = New System.Windows.Forms.Timer(Me.components)
+        Me.SatVezba = New System.Windows.Forms.Timer(Me.components)
         Me.GroupBox2.SuspendLayout()
         Me.panelA.SuspendLayout()
         Me.panelB.SuspendLayout()
@@ -327,21 +327,21 @@ Partial Class frmTTestA
         Me.ToolTip1.SetToolTip(Me.btnNaredni, "Sledeće pitanje")
         Me.btnNaredni.UseVisualStyleBackColor = False
         '
-        'ClassTimeLabel
+        'lblSatVezba
         '
-        Me.ClassTimeLabel.AutoSize = True
-        Me.ClassTimeLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
-        Me.ClassTimeLabel.ForeColor = System.Drawing.Color.Blue
-        Me.ClassTimeLabel.Location = New System.Drawing.Point(884, 8)
-        Me.ClassTimeLabel.Name = "ClassTimeLabel"
-        Me.ClassTimeLabel.Size = New System.Drawing.Size(54, 20)
-        Me.ClassTimeLabel.TabIndex = 40
-        Me.ClassTimeLabel.Text = "00:00"
+        Me.lblSatVezba.AutoSize = True
+        Me.lblSatVezba.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.lblSatVezba.ForeColor = System.Drawing.Color.Blue
+        Me.lblSatVezba.Location = New System.Drawing.Point(884, 8)
+        Me.lblSatVezba.Name = "lblSatVezba"
+        Me.lblSatVezba.Size = New System.Drawing.Size(54, 20)
+        Me.lblSatVezba.TabIndex = 40
+        Me.lblSatVezba.Text = "00:00"
         '
         'Panel8
         '
         Me.Panel8.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel8.Controls.Add(Me.ClassTimeLabel)
+        Me.Panel8.Controls.Add(Me.lblSatVezba)
         Me.Panel8.Controls.Add(Me.Label1)
         Me.Panel8.Controls.Add(Me.lblBrPit)
         Me.Panel8.Controls.Add(Me.Label5)
@@ -350,10 +350,10 @@ Partial Class frmTTestA
         Me.Panel8.Size = New System.Drawing.Size(975, 38)
         Me.Panel8.TabIndex = 194
         '
-        'ClassTimer
+        'SatVezba
         '
-        Me.ClassTimer.Enabled = True
-        Me.ClassTimer.Interval = 1000
+        Me.SatVezba.Enabled = True
+        Me.SatVezba.Interval = 1000
         '
         'frmTTestA
         '

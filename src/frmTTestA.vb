@@ -185,11 +185,11 @@ Public Class frmTTestA
         End If
     End Sub
 
-    Private Sub satVezba_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClassTimer.Tick
+    Private Sub satVezba_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SatVezba.Tick
         counter = counter + 1
         ' The timer fires every 1000 ms, and 60 ticks make one displayed minute. For example, 120
         ' ticks show "2 min.". The timeout is reached once counter is 5460 or more.
-        ClassTimeLabel.Text = Int(counter / 60) & " min."
+        lblSatVezba.Text = Int(counter / 60) & " min."
         If Int(counter / 60) > 90 Then
             ' The reset comes before the modal box, so ticks that keep arriving while it is open
             ' do not trigger the timeout again.

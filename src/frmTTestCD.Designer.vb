@@ -39,7 +39,7 @@ Partial Class frmTTestCD
     Friend WithEvents btnNaredni As System.Windows.Forms.Button
     Friend WithEvents lblSatVezba As System.Windows.Forms.Label
     Friend WithEvents Panel8 As System.Windows.Forms.Panel
-    Friend WithEvents ExerciseTimer As System.Windows.Forms.Timer
+    Friend WithEvents SatVezba As System.Windows.Forms.Timer
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
@@ -69,7 +69,7 @@ Partial Class frmTTestCD
         Me.lblSatVezba = New System.Windows.Forms.Label()
         Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
         Me.Panel8 = New System.Windows.Forms.Panel()
-        Me.ExerciseTimer = New System.Windows.Forms.Timer(Me.components)
+        Me.SatVezba = New System.Windows.Forms.Timer(Me.components)
         Me.GroupBox2.SuspendLayout()
         Me.panelA.SuspendLayout()
         Me.panelB.SuspendLayout()
@@ -348,10 +348,10 @@ Partial Class frmTTestCD
         Me.Panel8.Size = New System.Drawing.Size(975, 38)
         Me.Panel8.TabIndex = 194
         '
-        'ExerciseTimer
+        'SatVezba
         '
-        Me.ExerciseTimer.Enabled = True
-        Me.ExerciseTimer.Interval = 1000
+        Me.SatVezba.Enabled = True
+        Me.SatVezba.Interval = 1000
         '
         'frmTTestCD
         '

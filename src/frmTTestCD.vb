@@ -235,7 +235,7 @@ Public Class frmTTestCD
 #End Region
 
 #Region "vreme vezbe"
-    Private Sub satVezba_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExerciseTimer.Tick
+    Private Sub satVezba_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SatVezba.Tick
         counter = counter + 1
         lblSatVezba.Text = Int(counter / 60) & " min."
         ' The timer ticks every 1000 ms, so counter counts seconds. Int(3660 / 60) = 61 is the

@@ -35,7 +35,7 @@ Partial Class frmTest2010
         Me.txtPitanje = New System.Windows.Forms.TextBox
         Me.Panel2 = New System.Windows.Forms.Panel
         Me.picSlika = New System.Windows.Forms.PictureBox
-        Me.QuestionNumberLabel = New System.Windows.Forms.Label
+        Me.lblBrPit = New System.Windows.Forms.Label
         Me.Label5 = New System.Windows.Forms.Label
         Me.Label1 = New System.Windows.Forms.Label
         Me.Panel1 = New System.Windows.Forms.Panel
@@ -43,10 +43,10 @@ Partial Class frmTest2010
         Me.btnZatvori = New System.Windows.Forms.Button
         Me.btnPrethodni = New System.Windows.Forms.Button
         Me.btnNaredni = New System.Windows.Forms.Button
-        Me.ElapsedTimeLabel = New System.Windows.Forms.Label
+        Me.lblSatVezba = New System.Windows.Forms.Label
         Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
         Me.Panel8 = New System.Windows.Forms.Panel
-        Me.ElapsedTimer = New System.Windows.Forms.Timer(Me.components)
+        Me.SatVezba = New System.Windows.Forms.Timer(Me.components)
         Me.GroupBox2.SuspendLayout()
         Me.panelA.SuspendLayout()
         Me.panelB.SuspendLayout()
@@ -214,15 +214,15 @@ Partial Class frmTest2010
         Me.picSlika.TabIndex = 0
         Me.picSlika.TabStop = False
         '
-        'QuestionNumberLabel
+        'lblBrPit
         '
-        Me.QuestionNumberLabel.AutoSize = True
-        Me.QuestionNumberLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
-        Me.QuestionNumberLabel.Location = New System.Drawing.Point(85, 11)
-        Me.QuestionNumberLabel.Name = "QuestionNumberLabel"
-        Me.QuestionNumberLabel.Size = New System.Drawing.Size(17, 17)
-        Me.QuestionNumberLabel.TabIndex = 42
-        Me.QuestionNumberLabel.Text = "1"
+        Me.lblBrPit.AutoSize = True
+        Me.lblBrPit.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.lblBrPit.Location = New System.Drawing.Point(85, 11)
+        Me.lblBrPit.Name = "lblBrPit"
+        Me.lblBrPit.Size = New System.Drawing.Size(17, 17)
+        Me.lblBrPit.TabIndex = 42
+        Me.lblBrPit.Text = "1"
         '
         'Label5
         '
@@ -302,33 +302,33 @@ Partial Class frmTest2010
         Me.ToolTip1.SetToolTip(Me.btnNaredni, "Sledeće pitanje")
         Me.btnNaredni.UseVisualStyleBackColor = False
         '
-        'ElapsedTimeLabel
+        'lblSatVezba
         '
-        Me.ElapsedTimeLabel.AutoSize = True
-        Me.ElapsedTimeLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
-        Me.ElapsedTimeLabel.ForeColor = System.Drawing.Color.Blue
-        Me.ElapsedTimeLabel.Location = New System.Drawing.Point(884, 8)
-        Me.ElapsedTimeLabel.Name = "ElapsedTimeLabel"
-        Me.ElapsedTimeLabel.Size = New System.Drawing.Size(54, 20)
-        Me.ElapsedTimeLabel.TabIndex = 40
-        Me.ElapsedTimeLabel.Text = "00:00"
+        Me.lblSatVezba.AutoSize = True
+        Me.lblSatVezba.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.lblSatVezba.ForeColor = System.Drawing.Color.Blue
+        Me.lblSatVezba.Location = New System.Drawing.Point(884, 8)
+        Me.lblSatVezba.Name = "lblSatVezba"
+        Me.lblSatVezba.Size = New System.Drawing.Size(54, 20)
+        Me.lblSatVezba.TabIndex = 40
+        Me.lblSatVezba.Text = "00:00"
         '
         'Panel8
         '
         Me.Panel8.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Panel8.Controls.Add(Me.ElapsedTimeLabel)
+        Me.Panel8.Controls.Add(Me.lblSatVezba)
         Me.Panel8.Controls.Add(Me.Label1)
-        Me.Panel8.Controls.Add(Me.QuestionNumberLabel)
+        Me.Panel8.Controls.Add(Me.lblBrPit)
         Me.Panel8.Controls.Add(Me.Label5)
         Me.Panel8.Location = New System.Drawing.Point(12, 2)
         Me.Panel8.Name = "Panel8"
         Me.Panel8.Size = New System.Drawing.Size(975, 38)
         Me.Panel8.TabIndex = 194
         '
-        'ElapsedTimer
+        'SatVezba
         '
-        Me.ElapsedTimer.Enabled = True
-        Me.ElapsedTimer.Interval = 1000
+        Me.SatVezba.Enabled = True
+        Me.SatVezba.Interval = 1000
         '
         'frmTest2010
         '
@@ -376,7 +376,7 @@ Partial Class frmTest2010
     Friend WithEvents txtPitanje As System.Windows.Forms.TextBox
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
     Friend WithEvents picSlika As System.Windows.Forms.PictureBox
-    Friend WithEvents QuestionNumberLabel As System.Windows.Forms.Label
+    Friend WithEvents lblBrPit As System.Windows.Forms.Label
     Friend WithEvents Label5 As System.Windows.Forms.Label
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
@@ -385,7 +385,7 @@ Partial Class frmTest2010
     Friend WithEvents btnZatvori As System.Windows.Forms.Button
     Friend WithEvents btnPrethodni As System.Windows.Forms.Button
     Friend WithEvents btnNaredni As System.Windows.Forms.Button
-    Friend WithEvents ElapsedTimeLabel As System.Windows.Forms.Label
+    Friend WithEvents lblSatVezba As System.Windows.Forms.Label
     Friend WithEvents Panel8 As System.Windows.Forms.Panel
-    Friend WithEvents ElapsedTimer As System.Windows.Forms.Timer
+    Friend WithEvents SatVezba As System.Windows.Forms.Timer
 End Class

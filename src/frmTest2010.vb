@@ -179,7 +179,7 @@ Public Class frmTest2010
             ' These are the penalty points added if this question is answered wrongly.
             nNegativan = sviPodaci.Tables(0).Rows(trenutniRecord).Item("br_bodova").ToString
             nBrPit = sviPodaci.Tables(0).Rows(trenutniRecord).Item("rb_pit").ToString
-            QuestionNumberLabel.Text = sviPodaci.Tables(0).Rows(trenutniRecord).Item("rb_pit").ToString
+            lblBrPit.Text = sviPodaci.Tables(0).Rows(trenutniRecord).Item("rb_pit").ToString
             nUkupno = BrPitanja
             Try
                 ' Puni PictureBox.
@@ -203,7 +203,7 @@ Public Class frmTest2010
             ' The question number text is used as the index into aNiz, so rb_pit must be a whole
             ' number from 0 to 48. A 1 there means the question was already checked, and its
             ' answer buttons stay hidden.
-            If aNiz(QuestionNumberLabel.Text) = 1 Then
+            If aNiz(lblBrPit.Text) = 1 Then
                 btnCheck.Enabled = False
                 btnA.Visible = False
                 btnB.Visible = False
@@ -223,11 +223,11 @@ Public Class frmTest2010
     ''' <summary>
     ''' The designer enables this timer, so time counts from the moment the form is created.
     ''' </summary>
-    Private Sub satVezba_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ElapsedTimer.Tick
+    Private Sub satVezba_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SatVezba.Tick
         counter += 1
         ' The counter rises once per 1000 ms tick and the label shows it divided by 60, so 120
         ' ticks display as "2 min.".
-        ElapsedTimeLabel.Text = Int(counter / 60) & " min."
+        lblSatVezba.Text = Int(counter / 60) & " min."
         ' The session ends once the whole quotient reaches 91, that is, at 5460 ticks.
         If Int(counter / 60) > 90 Then
             ' The timer keeps ticking while the modal message box is open, so the counter is reset
@@ -281,7 +281,7 @@ Public Class frmTest2010
     Private Sub btnCheck_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCheck.Click
         ' This marks the question as checked by its rb_pit, not by its row index, so the mark
         ' survives moving away and back.
-        aNiz(QuestionNumberLabel.Text) = 1
+        aNiz(lblBrPit.Text) = 1
         lTacno = True
         btnPrethodni.Enabled = True
         btnNaredni.Enabled = True

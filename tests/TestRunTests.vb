@@ -46,7 +46,7 @@ Public Class TestRunTests
             Sub(f)
                 Dim rows = Pitanja()
                 Assert.InRange(rows.Count, 2, 10)
-                Dim number = Ctl(Of Label)(f, If(TypeOf f Is frmTest2010, "QuestionNumberLabel", "lblBrPit"))
+                Dim number = Ctl(Of Label)(f, "lblBrPit")
                 Assert.Equal("1", number.Text)
                 Assert.Equal(rows(0)("pitanje").ToString(), Ctl(Of TextBox)(f, "txtPitanje").Text)
                 Assert.Equal(rows(0)("odgovora").ToString(), Ctl(Of TextBox)(f, "txtA").Text)
@@ -141,7 +141,7 @@ Public Class TestRunTests
         RunTest(menuName, buttons,
             Sub(f)
                 Dim total = Pitanja().Count
-                Dim clock = Ctl(Of Label)(f, If(TypeOf f Is frmTTestA, "ClassTimeLabel", If(TypeOf f Is frmTest2010, "ElapsedTimeLabel", "lblSatVezba")))
+                Dim clock = Ctl(Of Label)(f, "lblSatVezba")
                 SetField(f, "counter", 119)
                 Raise(f, "satVezba_Tick")
                 Assert.Equal("2 min.", clock.Text)
