@@ -50,7 +50,7 @@ Public Class ATestForm
 
     End Sub
 
-    Private Sub frmVVezbaA_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub ATestForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim pitanje(3000) As Integer
         Dim odgovora(3000) As Integer
         Dim odgovorb(3000) As Integer

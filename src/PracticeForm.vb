@@ -46,7 +46,7 @@ Public Class PracticeForm
         Me.Close()
     End Sub
 
-    Private Sub frmVVezbaB_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub PracticeForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Any failure while opening the database or showing the first question is shown, and
         ' the form closes. The letter images below load outside the Try.
         Try

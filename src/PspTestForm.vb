@@ -47,7 +47,7 @@ Public Class PspTestForm
         Me.Close()
     End Sub
 
-    Private Sub frmVVezbaPSP_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub PspTestForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim fA(3000) As Integer
         Dim cA(3000) As Integer

@@ -38,7 +38,7 @@ Public Class QuizForm
         conn.Close()
         Me.Close()
     End Sub
-    Private Sub frmVVezbaA_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub QuizForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' The database path is built from the startup folder. The image paths are relative to
             ' the current working directory instead.

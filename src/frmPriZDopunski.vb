@@ -18,7 +18,7 @@ Public Class frmPriZDopunski
     ''' </summary>
     Private trenutniRecord As Integer = 0
 
-    Private Sub frmPriZOpasnost_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmPriZDopunski_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim da As New OleDbDataAdapter
         Try
             Dim cn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Application.StartupPath & "\" & PutDoBaze & ";Jet OLEDB:Database Password=DB_PASSWORD;")

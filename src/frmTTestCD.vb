@@ -45,7 +45,7 @@ Public Class frmTTestCD
 #End Region
 
 #Region "opcije i podaci pri startu"
-    Private Sub frmTTestB_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmTTestCD_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim myCmd As OleDbCommand
 

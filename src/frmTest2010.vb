@@ -44,7 +44,7 @@ Public Class frmTest2010
     End Sub
 
 
-    Private Sub frmTTestB_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmTest2010_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim aUvezak(3000) As Integer
         Dim aUprava(3000) As Integer
         Dim aUpravlj(3000) As Integer
