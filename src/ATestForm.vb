@@ -51,12 +51,6 @@ Public Class ATestForm
     End Sub
 
     Private Sub ATestForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim pitanje(3000) As Integer
-        Dim odgovora(3000) As Integer
-        Dim odgovorb(3000) As Integer
-        Dim odgovorc(3000) As Integer
-        Dim komentar(3000) As Integer
-        Dim zakon(3000) As Integer
         Try
 
             ' The database path is built from Application.StartupPath. Image paths below are

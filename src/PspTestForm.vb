@@ -49,13 +49,6 @@ Public Class PspTestForm
 
     Private Sub PspTestForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        Dim fA(3000) As Integer
-        Dim cA(3000) As Integer
-        Dim bA(3000) As Integer
-        Dim aA(3000) As Integer
-        Dim dA(3000) As Integer
-        Dim oA(3000) As Integer
-
         ' Any database or picture error during loading is shown, and the form closes.
         ' prikazisliku's table and row checks keep an empty DataSet from being read.
         Try

@@ -38,13 +38,6 @@ Public Class frmTTestA
         Me.Close()
     End Sub
     Private Sub frmTTestA_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim aRed(3000) As Integer
-        Dim aPit(3000) As Integer
-        Dim aRed1(3000) As Integer
-        Dim aPit1(3000) As Integer
-        Dim aRed2(3000) As Integer
-        Dim aPit2(3000) As Integer
-
         Try
             conn = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Application.StartupPath & "\" & PutDoBaze & ";Jet OLEDB:Database Password=DB_PASSWORD_PLACEHOLDER;")
             conn.Open()

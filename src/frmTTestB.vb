@@ -40,12 +40,6 @@ Public Class frmTTestB
    End Sub
 
    Private Sub frmTTestB_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-      Dim aImeB(3000) As Integer
-      Dim aImeOdgovora(3000) As Integer
-      Dim aSifraPitanja(3000) As Integer
-      Dim aSifraSlike(3000) As Integer
-      Dim aOdgovorio(3000) As Integer
-
       Try
          conn = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Application.StartupPath & "\L.mdb;Jet OLEDB:Database Password=DB_PASSWORD;")
          conn.Open()

@@ -76,18 +76,6 @@ Public Class frmTTestPSP
 
     Private Sub frmTTestPSP_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        Dim nWerty(3000) As Integer
-
-        Dim nPitanje(3000) As Integer
-
-        Dim nTacan1(3000) As Integer
-
-        Dim nNegativan(3000) As Integer
-
-        Dim nSlike(3000) As Integer
-
-        Dim nOdgovarajuci(3000) As Integer
-
         ' Any failure while loading is shown, and the form closes.
         ' prikazisliku checks the table and row counts before reading.
         Try

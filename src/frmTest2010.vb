@@ -45,16 +45,6 @@ Public Class frmTest2010
 
 
     Private Sub frmTest2010_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim aUvezak(3000) As Integer
-        Dim aUprava(3000) As Integer
-        Dim aUpravlj(3000) As Integer
-        Dim aUslug(3000) As Integer
-        Dim aOstalo(3000) As Integer
-
-
-        Dim aBrojevi(3000) As Integer
-        Dim aBr2(3000) As Integer
-
         Try
             ' Formiraj vezu.
             conn = New OleDb.OleDbConnection _
