@@ -168,7 +168,7 @@ Public Class ATestForm
             If sviPodaci.Tables(0).Rows.Count > 0 Then
 
                 Dim sPutDoSlikeQS As String = PutDoSlika & sviPodaci.Tables(0).Rows(trenutniRecord)("sif_slike").ToString & ".qs"
-                Dim sPutDoSlikeJPG As String = PutDoSlika & sviPodaci.Tables(0).Rows(trenutniRecord)("sif_slike").ToString & ".gif"
+                Dim sPutDoSlikeGIF As String = PutDoSlika & sviPodaci.Tables(0).Rows(trenutniRecord)("sif_slike").ToString & ".gif"
                 Dim nZapisUkupno As Integer = CInt(sviPodaci.Tables(0).Rows.Count)
                 txtPitanje.Text = sviPodaci.Tables(0).Rows(trenutniRecord)("pitanje").ToString
                 txtA.Text = sviPodaci.Tables(0).Rows(trenutniRecord)("odgovora").ToString
@@ -194,7 +194,7 @@ Public Class ATestForm
                 ' The .gif is tried first and the .qs file second. If the .qs also fails, the
                 ' exception goes on to the caller.
                 Try
-                    picSlika.Image = Image.FromFile(sPutDoSlikeJPG)
+                    picSlika.Image = Image.FromFile(sPutDoSlikeGIF)
                 Catch
                     picSlika.Image = Image.FromFile(sPutDoSlikeQS)
                 End Try

@@ -167,9 +167,9 @@ Public Class PspTestForm
     ''' </summary>
     Private Sub prikazisliku()
         If sviPodaci.Tables.Count > 0 AndAlso sviPodaci.Tables(0).Rows.Count > 0 Then
-            Dim sliq As String = PutDoSlika & sviPodaci.Tables(0).Rows(trenutniRecord)("sif_slike").ToString & ".qs"
-            Dim sliga As String = PutDoSlika & sviPodaci.Tables(0).Rows(trenutniRecord)("sif_slike").ToString & ".gif"
-            Dim bPitanja As Integer = sviPodaci.Tables(0).Rows.Count
+            Dim sPutDoSlikeQS As String = PutDoSlika & sviPodaci.Tables(0).Rows(trenutniRecord)("sif_slike").ToString & ".qs"
+            Dim sPutDoSlikeGIF As String = PutDoSlika & sviPodaci.Tables(0).Rows(trenutniRecord)("sif_slike").ToString & ".gif"
+            Dim nPitanja As Integer = sviPodaci.Tables(0).Rows.Count
             txtPitanje.Text = sviPodaci.Tables(0).Rows(trenutniRecord)("pitanje").ToString
             txtA.Text = sviPodaci.Tables(0).Rows(trenutniRecord)("odgovora").ToString
             txtB.Text = sviPodaci.Tables(0).Rows(trenutniRecord)("odgovorb").ToString
@@ -186,14 +186,14 @@ Public Class PspTestForm
             lblBrPit.Text = sviPodaci.Tables(0).Rows(trenutniRecord)("rb_pit").ToString
 
             ' The total shown is the number of loaded rows, not the highest rb_pit.
-            nTacnoUkupno = bPitanja
+            nTacnoUkupno = nPitanja
             lblUkupno.Text = nTacnoUkupno.ToString
             ' The .gif picture is tried first and the .qs file is the fallback. If both fail,
             ' the exception leaves this method.
             Try
-                picSlika.Image = Image.FromFile(sliga)
+                picSlika.Image = Image.FromFile(sPutDoSlikeGIF)
             Catch
-                picSlika.Image = Image.FromFile(sliq)
+                picSlika.Image = Image.FromFile(sPutDoSlikeQS)
             End Try
 
             ' Questions with an empty third answer hide option C completely.
@@ -345,15 +345,13 @@ Public Class PspTestForm
             ' wrong or missed.
             nUkuNegativan += nNegativan
             lblBrBod.Text = nUkuNegativan
-            Dim nKonst As Double
-            Dim strBody As String
+            Dim dProcNegativnih As Double
             ' The share of the total possible penalty, in percent. For example, 9 points lost
             ' out of a sum of 120 gives 7.5, shown as "7.50%", and that is over the 7 limit.
             ' The division is floating point, so a zero sum gives Infinity or NaN rather than
             ' an exception.
-            nKonst = nUkuNegativan / nSumNegativan * 100
-            strBody = String.Format("{0:n2}", nKonst) & "%"
-            lblProcNegativnih.Text = strBody
+            dProcNegativnih = nUkuNegativan / nSumNegativan * 100
+            lblProcNegativnih.Text = String.Format("{0:n2}", dProcNegativnih) & "%"
         Else
             nTacnoResen += 1
             lblCount.Text = nTacnoResen.ToString

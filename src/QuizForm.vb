@@ -158,7 +158,7 @@ Public Class QuizForm
     Private Sub prikazisliku()
         If sviPodaci.Tables.Count > 0 AndAlso sviPodaci.Tables(0).Rows.Count > 0 Then
             Dim ImeSlike As String = PutDoSlika & CStr(sviPodaci.Tables(0).Rows(trenutniRecord)("sif_slike").ToString) & ".qs"
-            Dim ImeKomentar As String = PutDoSlika & CStr(sviPodaci.Tables(0).Rows(trenutniRecord)("sif_slike").ToString) & ".gif"
+            Dim ImeSlikeGif As String = PutDoSlika & CStr(sviPodaci.Tables(0).Rows(trenutniRecord)("sif_slike").ToString) & ".gif"
             Dim N As Integer = sviPodaci.Tables(0).Rows.Count
 
             txtPitanje.Text = sviPodaci.Tables(0).Rows(trenutniRecord)("pitanje").ToString
@@ -184,7 +184,7 @@ Public Class QuizForm
             Try
                 ' The .gif file is tried first and the .qs file is the fallback. If neither loads,
                 ' the exception leaves this method.
-                picSlika.Image = Image.FromFile(ImeKomentar)
+                picSlika.Image = Image.FromFile(ImeSlikeGif)
             Catch
                 picSlika.Image = Image.FromFile(ImeSlike)
             End Try

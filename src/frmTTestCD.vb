@@ -178,7 +178,7 @@ Public Class frmTTestCD
             If sviPodaci.Tables(0).Rows.Count > 0 Then
 
                 Dim putDoSlike As String = PutDoSlika & sviPodaci.Tables(0).Rows(trenutniRecord)("sif_slike").ToString & ".qs"
-                Dim nBrPit1 As Integer = sviPodaci.Tables(0).Rows.Count
+                Dim nPitanja As Integer = sviPodaci.Tables(0).Rows.Count
 
                 txtPitanje.Text = (sviPodaci.Tables(0).Rows(trenutniRecord)("pitanje").ToString)
                 txtA.Text = (sviPodaci.Tables(0).Rows(trenutniRecord)("odgovora").ToString)
@@ -195,7 +195,7 @@ Public Class frmTTestCD
                 nBrPit = CInt(sviPodaci.Tables(0).Rows(trenutniRecord)("rb_pit").ToString)
                 lblBrPit.Text = sviPodaci.Tables(0).Rows(trenutniRecord)("rb_pit").ToString
 
-                nUkupno = nBrPit1
+                nUkupno = nPitanja
 
                 Try
                     ' A missing picture leaves the previous image in place.
