@@ -169,7 +169,7 @@ Public Class ATestForm
 
                 Dim sPutDoSlikeQS As String = PutDoSlika & sviPodaci.Tables(0).Rows(trenutniRecord)("sif_slike").ToString & ".qs"
                 Dim sPutDoSlikeGIF As String = PutDoSlika & sviPodaci.Tables(0).Rows(trenutniRecord)("sif_slike").ToString & ".gif"
-                Dim nZapisUkupno As Integer = CInt(sviPodaci.Tables(0).Rows.Count)
+                Dim nZapisUkupno As Integer = sviPodaci.Tables(0).Rows.Count
                 txtPitanje.Text = sviPodaci.Tables(0).Rows(trenutniRecord)("pitanje").ToString
                 txtA.Text = sviPodaci.Tables(0).Rows(trenutniRecord)("odgovora").ToString
                 txtB.Text = sviPodaci.Tables(0).Rows(trenutniRecord)("odgovorb").ToString

@@ -61,7 +61,7 @@ Public Class PracticeForm
             ' nSumNegativan is the sum of br_bodova over all PITANJA rows and is the denominator
             ' of every penalty percentage. If it is zero, the Double division gives Infinity or
             ' NaN instead of throwing.
-            nSumNegativan = CInt(Int(cmdSumNegativan.ExecuteScalar))
+            nSumNegativan = Int(cmdSumNegativan.ExecuteScalar)
             conn.Close()
 
             Dim sSQL As String
@@ -242,7 +242,7 @@ Public Class PracticeForm
         Dim dProcNegativnih As Double
         'satnica
         counter += 1
-        lblSatVezba.Text = CStr(Int(counter / 60)) & " min."
+        lblSatVezba.Text = Int(counter / 60) & " min."
 
         ' SatVezba ticks every 1000 ms, so counter is in seconds. The test ends when the whole
         ' minutes exceed 60: at counter 3659 Int gives 60 and it goes on, at 3660 it gives 61 and

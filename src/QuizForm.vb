@@ -157,8 +157,8 @@ Public Class QuizForm
 
     Private Sub prikazisliku()
         If sviPodaci.Tables.Count > 0 AndAlso sviPodaci.Tables(0).Rows.Count > 0 Then
-            Dim ImeSlike As String = PutDoSlika & CStr(sviPodaci.Tables(0).Rows(trenutniRecord)("sif_slike").ToString) & ".qs"
-            Dim ImeSlikeGif As String = PutDoSlika & CStr(sviPodaci.Tables(0).Rows(trenutniRecord)("sif_slike").ToString) & ".gif"
+            Dim ImeSlike As String = PutDoSlika & sviPodaci.Tables(0).Rows(trenutniRecord)("sif_slike").ToString & ".qs"
+            Dim ImeSlikeGif As String = PutDoSlika & sviPodaci.Tables(0).Rows(trenutniRecord)("sif_slike").ToString & ".gif"
             Dim N As Integer = sviPodaci.Tables(0).Rows.Count
 
             txtPitanje.Text = sviPodaci.Tables(0).Rows(trenutniRecord)("pitanje").ToString

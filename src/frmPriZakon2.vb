@@ -30,9 +30,7 @@ Public Class frmPriZakon2
         Me.ResumeLayout()
     End Sub
     Public Function SetSearchMode() As RichTextBoxFinds
-        Dim Ret As RichTextBoxFinds
-        Ret = RichTextBoxFinds.None
-        Return CType(Ret, RichTextBoxFinds)
+        Return RichTextBoxFinds.None
     End Function
 
     Private Sub btnNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNext.Click

@@ -72,7 +72,7 @@ Public Class frmTBrojB
             ' The twelve columns must exist with the same names in both testovi and PitanjaStrukt.
             strpitanje2 = "INSERT INTO Pitanja ( sif_pit, pitanje, odgovora, odgovorb, odgovorc, komentar, zakon, sif_slike, br_bodova, odgovorioa, odgovoriob, odgovorioc)" _
             & "SELECT sif_pit, pitanje, odgovora, odgovorb, odgovorc, komentar, zakon, sif_slike, br_bodova, odgovorioa, odgovoriob, odgovorioc  " _
-            & "FROM(testovi)WHERE sif_pit IN (SELECT sif_pit FROM NovaFiks WHERE rb_fiksne=" & CStr(nBrojTesta) & ")"
+            & "FROM(testovi)WHERE sif_pit IN (SELECT sif_pit FROM NovaFiks WHERE rb_fiksne=" & nBrojTesta & ")"
 
 
             cmdobris = New OleDbCommand(strobris, conn)
@@ -138,7 +138,7 @@ Public Class frmTBrojB
             strpitanje1 = "SELECT PitanjaStrukt.* INTO Pitanja FROM PitanjaStrukt"
             strpitanje2 = "INSERT INTO Pitanja ( sif_pit, pitanje, odgovora, odgovorb, odgovorc, komentar, zakon, sif_slike, br_bodova, odgovorioa, odgovoriob, odgovorioc)" _
             & "SELECT sif_pit, pitanje, odgovora, odgovorb, odgovorc, komentar, zakon, sif_slike, br_bodova, odgovorioa, odgovoriob, odgovorioc  " _
-            & "FROM(testovi)WHERE sif_pit IN (SELECT sif_pit FROM NovaFiks WHERE rb_fiksne=" & CStr(nBrojTesta) & ")"
+            & "FROM(testovi)WHERE sif_pit IN (SELECT sif_pit FROM NovaFiks WHERE rb_fiksne=" & nBrojTesta & ")"
 
 
             cmdobris = New OleDbCommand(strobris, conn)
@@ -193,7 +193,7 @@ Public Class frmTBrojB
             strpitanje1 = "SELECT PitanjaStrukt.* INTO Pitanja FROM PitanjaStrukt"
             strpitanje2 = "INSERT INTO Pitanja ( sif_pit, pitanje, odgovora, odgovorb, odgovorc, komentar, zakon, sif_slike, br_bodova, odgovorioa, odgovoriob, odgovorioc)" _
             & "SELECT sif_pit, pitanje, odgovora, odgovorb, odgovorc, komentar, zakon, sif_slike, br_bodova, odgovorioa, odgovoriob, odgovorioc  " _
-            & "FROM(testovi)WHERE sif_pit IN (SELECT sif_pit FROM NovaFiks WHERE rb_fiksne=" & CStr(nBrojTesta) & ")"
+            & "FROM(testovi)WHERE sif_pit IN (SELECT sif_pit FROM NovaFiks WHERE rb_fiksne=" & nBrojTesta & ")"
 
 
             cmdobris = New OleDbCommand(strobris, conn)
@@ -248,7 +248,7 @@ Public Class frmTBrojB
             strpitanje1 = "SELECT PitanjaStrukt.* INTO Pitanja FROM PitanjaStrukt"
             strpitanje2 = "INSERT INTO Pitanja ( sif_pit, pitanje, odgovora, odgovorb, odgovorc, komentar, zakon, sif_slike, br_bodova, odgovorioa, odgovoriob, odgovorioc)" _
             & "SELECT sif_pit, pitanje, odgovora, odgovorb, odgovorc, komentar, zakon, sif_slike, br_bodova, odgovorioa, odgovoriob, odgovorioc  " _
-            & "FROM(testovi)WHERE sif_pit IN (SELECT sif_pit FROM NovaFiks WHERE rb_fiksne=" & CStr(nBrojTesta) & ")"
+            & "FROM(testovi)WHERE sif_pit IN (SELECT sif_pit FROM NovaFiks WHERE rb_fiksne=" & nBrojTesta & ")"
 
 
             cmdobris = New OleDbCommand(strobris, conn)
@@ -303,7 +303,7 @@ Public Class frmTBrojB
             strpitanje1 = "SELECT PitanjaStrukt.* INTO Pitanja FROM PitanjaStrukt"
             strpitanje2 = "INSERT INTO Pitanja ( sif_pit, pitanje, odgovora, odgovorb, odgovorc, komentar, zakon, sif_slike, br_bodova, odgovorioa, odgovoriob, odgovorioc)" _
             & "SELECT sif_pit, pitanje, odgovora, odgovorb, odgovorc, komentar, zakon, sif_slike, br_bodova, odgovorioa, odgovoriob, odgovorioc  " _
-            & "FROM(testovi)WHERE sif_pit IN (SELECT sif_pit FROM NovaFiks WHERE rb_fiksne=" & CStr(nBrojTesta) & ")"
+            & "FROM(testovi)WHERE sif_pit IN (SELECT sif_pit FROM NovaFiks WHERE rb_fiksne=" & nBrojTesta & ")"
 
 
             cmdobris = New OleDbCommand(strobris, conn)
@@ -358,7 +358,7 @@ Public Class frmTBrojB
             strpitanje1 = "SELECT PitanjaStrukt.* INTO Pitanja FROM PitanjaStrukt"
             strpitanje2 = "INSERT INTO Pitanja ( sif_pit, pitanje, odgovora, odgovorb, odgovorc, komentar, zakon, sif_slike, br_bodova, odgovorioa, odgovoriob, odgovorioc)" _
             & "SELECT sif_pit, pitanje, odgovora, odgovorb, odgovorc, komentar, zakon, sif_slike, br_bodova, odgovorioa, odgovoriob, odgovorioc  " _
-            & "FROM(testovi)WHERE sif_pit IN (SELECT sif_pit FROM NovaFiks WHERE rb_fiksne=" & CStr(nBrojTesta) & ")"
+            & "FROM(testovi)WHERE sif_pit IN (SELECT sif_pit FROM NovaFiks WHERE rb_fiksne=" & nBrojTesta & ")"
 
 
             cmdobris = New OleDbCommand(strobris, conn)
@@ -413,7 +413,7 @@ Public Class frmTBrojB
             strpitanje1 = "SELECT PitanjaStrukt.* INTO Pitanja FROM PitanjaStrukt"
             strpitanje2 = "INSERT INTO Pitanja ( sif_pit, pitanje, odgovora, odgovorb, odgovorc, komentar, zakon, sif_slike, br_bodova, odgovorioa, odgovoriob, odgovorioc)" _
             & "SELECT sif_pit, pitanje, odgovora, odgovorb, odgovorc, komentar, zakon, sif_slike, br_bodova, odgovorioa, odgovoriob, odgovorioc  " _
-            & "FROM(testovi)WHERE sif_pit IN (SELECT sif_pit FROM NovaFiks WHERE rb_fiksne=" & CStr(nBrojTesta) & ")"
+            & "FROM(testovi)WHERE sif_pit IN (SELECT sif_pit FROM NovaFiks WHERE rb_fiksne=" & nBrojTesta & ")"
 
 
             cmdobris = New OleDbCommand(strobris, conn)
@@ -468,7 +468,7 @@ Public Class frmTBrojB
             strpitanje1 = "SELECT PitanjaStrukt.* INTO Pitanja FROM PitanjaStrukt"
             strpitanje2 = "INSERT INTO Pitanja ( sif_pit, pitanje, odgovora, odgovorb, odgovorc, komentar, zakon, sif_slike, br_bodova, odgovorioa, odgovoriob, odgovorioc)" _
             & "SELECT sif_pit, pitanje, odgovora, odgovorb, odgovorc, komentar, zakon, sif_slike, br_bodova, odgovorioa, odgovoriob, odgovorioc  " _
-            & "FROM(testovi)WHERE sif_pit IN (SELECT sif_pit FROM NovaFiks WHERE rb_fiksne=" & CStr(nBrojTesta) & ")"
+            & "FROM(testovi)WHERE sif_pit IN (SELECT sif_pit FROM NovaFiks WHERE rb_fiksne=" & nBrojTesta & ")"
 
 
             cmdobris = New OleDbCommand(strobris, conn)
@@ -523,7 +523,7 @@ Public Class frmTBrojB
             strpitanje1 = "SELECT PitanjaStrukt.* INTO Pitanja FROM PitanjaStrukt"
             strpitanje2 = "INSERT INTO Pitanja ( sif_pit, pitanje, odgovora, odgovorb, odgovorc, komentar, zakon, sif_slike, br_bodova, odgovorioa, odgovoriob, odgovorioc)" _
             & "SELECT sif_pit, pitanje, odgovora, odgovorb, odgovorc, komentar, zakon, sif_slike, br_bodova, odgovorioa, odgovoriob, odgovorioc  " _
-            & "FROM(testovi)WHERE sif_pit IN (SELECT sif_pit FROM NovaFiks WHERE rb_fiksne=" & CStr(nBrojTesta) & ")"
+            & "FROM(testovi)WHERE sif_pit IN (SELECT sif_pit FROM NovaFiks WHERE rb_fiksne=" & nBrojTesta & ")"
 
 
             cmdobris = New OleDbCommand(strobris, conn)
@@ -578,7 +578,7 @@ Public Class frmTBrojB
             strpitanje1 = "SELECT PitanjaStrukt.* INTO Pitanja FROM PitanjaStrukt"
             strpitanje2 = "INSERT INTO Pitanja ( sif_pit, pitanje, odgovora, odgovorb, odgovorc, komentar, zakon, sif_slike, br_bodova, odgovorioa, odgovoriob, odgovorioc)" _
             & "SELECT sif_pit, pitanje, odgovora, odgovorb, odgovorc, komentar, zakon, sif_slike, br_bodova, odgovorioa, odgovoriob, odgovorioc  " _
-            & "FROM(testovi)WHERE sif_pit IN (SELECT sif_pit FROM NovaFiks WHERE rb_fiksne=" & CStr(nBrojTesta) & ")"
+            & "FROM(testovi)WHERE sif_pit IN (SELECT sif_pit FROM NovaFiks WHERE rb_fiksne=" & nBrojTesta & ")"
 
 
             cmdobris = New OleDbCommand(strobris, conn)
@@ -633,7 +633,7 @@ Public Class frmTBrojB
             strpitanje1 = "SELECT PitanjaStrukt.* INTO Pitanja FROM PitanjaStrukt"
             strpitanje2 = "INSERT INTO Pitanja ( sif_pit, pitanje, odgovora, odgovorb, odgovorc, komentar, zakon, sif_slike, br_bodova, odgovorioa, odgovoriob, odgovorioc)" _
             & "SELECT sif_pit, pitanje, odgovora, odgovorb, odgovorc, komentar, zakon, sif_slike, br_bodova, odgovorioa, odgovoriob, odgovorioc  " _
-            & "FROM(testovi)WHERE sif_pit IN (SELECT sif_pit FROM NovaFiks WHERE rb_fiksne=" & CStr(nBrojTesta) & ")"
+            & "FROM(testovi)WHERE sif_pit IN (SELECT sif_pit FROM NovaFiks WHERE rb_fiksne=" & nBrojTesta & ")"
 
 
             cmdobris = New OleDbCommand(strobris, conn)
@@ -688,7 +688,7 @@ Public Class frmTBrojB
             strpitanje1 = "SELECT PitanjaStrukt.* INTO Pitanja FROM PitanjaStrukt"
             strpitanje2 = "INSERT INTO Pitanja ( sif_pit, pitanje, odgovora, odgovorb, odgovorc, komentar, zakon, sif_slike, br_bodova, odgovorioa, odgovoriob, odgovorioc)" _
             & "SELECT sif_pit, pitanje, odgovora, odgovorb, odgovorc, komentar, zakon, sif_slike, br_bodova, odgovorioa, odgovoriob, odgovorioc  " _
-            & "FROM(testovi)WHERE sif_pit IN (SELECT sif_pit FROM NovaFiks WHERE rb_fiksne=" & CStr(nBrojTesta) & ")"
+            & "FROM(testovi)WHERE sif_pit IN (SELECT sif_pit FROM NovaFiks WHERE rb_fiksne=" & nBrojTesta & ")"
 
 
             cmdobris = New OleDbCommand(strobris, conn)
@@ -743,7 +743,7 @@ Public Class frmTBrojB
             strpitanje1 = "SELECT PitanjaStrukt.* INTO Pitanja FROM PitanjaStrukt"
             strpitanje2 = "INSERT INTO Pitanja ( sif_pit, pitanje, odgovora, odgovorb, odgovorc, komentar, zakon, sif_slike, br_bodova, odgovorioa, odgovoriob, odgovorioc)" _
             & "SELECT sif_pit, pitanje, odgovora, odgovorb, odgovorc, komentar, zakon, sif_slike, br_bodova, odgovorioa, odgovoriob, odgovorioc  " _
-            & "FROM(testovi)WHERE sif_pit IN (SELECT sif_pit FROM NovaFiks WHERE rb_fiksne=" & CStr(nBrojTesta) & ")"
+            & "FROM(testovi)WHERE sif_pit IN (SELECT sif_pit FROM NovaFiks WHERE rb_fiksne=" & nBrojTesta & ")"
 
 
             cmdobris = New OleDbCommand(strobris, conn)
@@ -798,7 +798,7 @@ Public Class frmTBrojB
             strpitanje1 = "SELECT PitanjaStrukt.* INTO Pitanja FROM PitanjaStrukt"
             strpitanje2 = "INSERT INTO Pitanja ( sif_pit, pitanje, odgovora, odgovorb, odgovorc, komentar, zakon, sif_slike, br_bodova, odgovorioa, odgovoriob, odgovorioc)" _
             & "SELECT sif_pit, pitanje, odgovora, odgovorb, odgovorc, komentar, zakon, sif_slike, br_bodova, odgovorioa, odgovoriob, odgovorioc  " _
-            & "FROM(testovi)WHERE sif_pit IN (SELECT sif_pit FROM NovaFiks WHERE rb_fiksne=" & CStr(nBrojTesta) & ")"
+            & "FROM(testovi)WHERE sif_pit IN (SELECT sif_pit FROM NovaFiks WHERE rb_fiksne=" & nBrojTesta & ")"
 
 
             cmdobris = New OleDbCommand(strobris, conn)
@@ -853,7 +853,7 @@ Public Class frmTBrojB
             strpitanje1 = "SELECT PitanjaStrukt.* INTO Pitanja FROM PitanjaStrukt"
             strpitanje2 = "INSERT INTO Pitanja ( sif_pit, pitanje, odgovora, odgovorb, odgovorc, komentar, zakon, sif_slike, br_bodova, odgovorioa, odgovoriob, odgovorioc)" _
             & "SELECT sif_pit, pitanje, odgovora, odgovorb, odgovorc, komentar, zakon, sif_slike, br_bodova, odgovorioa, odgovoriob, odgovorioc  " _
-            & "FROM(testovi)WHERE sif_pit IN (SELECT sif_pit FROM NovaFiks WHERE rb_fiksne=" & CStr(nBrojTesta) & ")"
+            & "FROM(testovi)WHERE sif_pit IN (SELECT sif_pit FROM NovaFiks WHERE rb_fiksne=" & nBrojTesta & ")"
 
 
             cmdobris = New OleDbCommand(strobris, conn)
@@ -908,7 +908,7 @@ Public Class frmTBrojB
             strpitanje1 = "SELECT PitanjaStrukt.* INTO Pitanja FROM PitanjaStrukt"
             strpitanje2 = "INSERT INTO Pitanja ( sif_pit, pitanje, odgovora, odgovorb, odgovorc, komentar, zakon, sif_slike, br_bodova, odgovorioa, odgovoriob, odgovorioc)" _
             & "SELECT sif_pit, pitanje, odgovora, odgovorb, odgovorc, komentar, zakon, sif_slike, br_bodova, odgovorioa, odgovoriob, odgovorioc  " _
-            & "FROM(testovi)WHERE sif_pit IN (SELECT sif_pit FROM NovaFiks WHERE rb_fiksne=" & CStr(nBrojTesta) & ")"
+            & "FROM(testovi)WHERE sif_pit IN (SELECT sif_pit FROM NovaFiks WHERE rb_fiksne=" & nBrojTesta & ")"
 
 
             cmdobris = New OleDbCommand(strobris, conn)
@@ -963,7 +963,7 @@ Public Class frmTBrojB
             strpitanje1 = "SELECT PitanjaStrukt.* INTO Pitanja FROM PitanjaStrukt"
             strpitanje2 = "INSERT INTO Pitanja ( sif_pit, pitanje, odgovora, odgovorb, odgovorc, komentar, zakon, sif_slike, br_bodova, odgovorioa, odgovoriob, odgovorioc)" _
             & "SELECT sif_pit, pitanje, odgovora, odgovorb, odgovorc, komentar, zakon, sif_slike, br_bodova, odgovorioa, odgovoriob, odgovorioc  " _
-            & "FROM(testovi)WHERE sif_pit IN (SELECT sif_pit FROM NovaFiks WHERE rb_fiksne=" & CStr(nBrojTesta) & ")"
+            & "FROM(testovi)WHERE sif_pit IN (SELECT sif_pit FROM NovaFiks WHERE rb_fiksne=" & nBrojTesta & ")"
 
 
             cmdobris = New OleDbCommand(strobris, conn)
@@ -1018,7 +1018,7 @@ Public Class frmTBrojB
             strpitanje1 = "SELECT PitanjaStrukt.* INTO Pitanja FROM PitanjaStrukt"
             strpitanje2 = "INSERT INTO Pitanja ( sif_pit, pitanje, odgovora, odgovorb, odgovorc, komentar, zakon, sif_slike, br_bodova, odgovorioa, odgovoriob, odgovorioc)" _
             & "SELECT sif_pit, pitanje, odgovora, odgovorb, odgovorc, komentar, zakon, sif_slike, br_bodova, odgovorioa, odgovoriob, odgovorioc  " _
-            & "FROM(testovi)WHERE sif_pit IN (SELECT sif_pit FROM NovaFiks WHERE rb_fiksne=" & CStr(nBrojTesta) & ")"
+            & "FROM(testovi)WHERE sif_pit IN (SELECT sif_pit FROM NovaFiks WHERE rb_fiksne=" & nBrojTesta & ")"
 
 
             cmdobris = New OleDbCommand(strobris, conn)
@@ -1073,7 +1073,7 @@ Public Class frmTBrojB
             strpitanje1 = "SELECT PitanjaStrukt.* INTO Pitanja FROM PitanjaStrukt"
             strpitanje2 = "INSERT INTO Pitanja ( sif_pit, pitanje, odgovora, odgovorb, odgovorc, komentar, zakon, sif_slike, br_bodova, odgovorioa, odgovoriob, odgovorioc)" _
             & "SELECT sif_pit, pitanje, odgovora, odgovorb, odgovorc, komentar, zakon, sif_slike, br_bodova, odgovorioa, odgovoriob, odgovorioc  " _
-            & "FROM(testovi)WHERE sif_pit IN (SELECT sif_pit FROM NovaFiks WHERE rb_fiksne=" & CStr(nBrojTesta) & ")"
+            & "FROM(testovi)WHERE sif_pit IN (SELECT sif_pit FROM NovaFiks WHERE rb_fiksne=" & nBrojTesta & ")"
 
 
             cmdobris = New OleDbCommand(strobris, conn)
@@ -1128,7 +1128,7 @@ Public Class frmTBrojB
             strpitanje1 = "SELECT PitanjaStrukt.* INTO Pitanja FROM PitanjaStrukt"
             strpitanje2 = "INSERT INTO Pitanja ( sif_pit, pitanje, odgovora, odgovorb, odgovorc, komentar, zakon, sif_slike, br_bodova, odgovorioa, odgovoriob, odgovorioc)" _
             & "SELECT sif_pit, pitanje, odgovora, odgovorb, odgovorc, komentar, zakon, sif_slike, br_bodova, odgovorioa, odgovoriob, odgovorioc  " _
-            & "FROM(testovi)WHERE sif_pit IN (SELECT sif_pit FROM NovaFiks WHERE rb_fiksne=" & CStr(nBrojTesta) & ")"
+            & "FROM(testovi)WHERE sif_pit IN (SELECT sif_pit FROM NovaFiks WHERE rb_fiksne=" & nBrojTesta & ")"
 
 
             cmdobris = New OleDbCommand(strobris, conn)
@@ -1183,7 +1183,7 @@ Public Class frmTBrojB
             strpitanje1 = "SELECT PitanjaStrukt.* INTO Pitanja FROM PitanjaStrukt"
             strpitanje2 = "INSERT INTO Pitanja ( sif_pit, pitanje, odgovora, odgovorb, odgovorc, komentar, zakon, sif_slike, br_bodova, odgovorioa, odgovoriob, odgovorioc)" _
             & "SELECT sif_pit, pitanje, odgovora, odgovorb, odgovorc, komentar, zakon, sif_slike, br_bodova, odgovorioa, odgovoriob, odgovorioc  " _
-            & "FROM(testovi)WHERE sif_pit IN (SELECT sif_pit FROM NovaFiks WHERE rb_fiksne=" & CStr(nBrojTesta) & ")"
+            & "FROM(testovi)WHERE sif_pit IN (SELECT sif_pit FROM NovaFiks WHERE rb_fiksne=" & nBrojTesta & ")"
 
 
             cmdobris = New OleDbCommand(strobris, conn)
@@ -1238,7 +1238,7 @@ Public Class frmTBrojB
             strpitanje1 = "SELECT PitanjaStrukt.* INTO Pitanja FROM PitanjaStrukt"
             strpitanje2 = "INSERT INTO Pitanja ( sif_pit, pitanje, odgovora, odgovorb, odgovorc, komentar, zakon, sif_slike, br_bodova, odgovorioa, odgovoriob, odgovorioc)" _
             & "SELECT sif_pit, pitanje, odgovora, odgovorb, odgovorc, komentar, zakon, sif_slike, br_bodova, odgovorioa, odgovoriob, odgovorioc  " _
-            & "FROM(testovi)WHERE sif_pit IN (SELECT sif_pit FROM NovaFiks WHERE rb_fiksne=" & CStr(nBrojTesta) & ")"
+            & "FROM(testovi)WHERE sif_pit IN (SELECT sif_pit FROM NovaFiks WHERE rb_fiksne=" & nBrojTesta & ")"
 
 
             cmdobris = New OleDbCommand(strobris, conn)
@@ -1293,7 +1293,7 @@ Public Class frmTBrojB
             strpitanje1 = "SELECT PitanjaStrukt.* INTO Pitanja FROM PitanjaStrukt"
             strpitanje2 = "INSERT INTO Pitanja ( sif_pit, pitanje, odgovora, odgovorb, odgovorc, komentar, zakon, sif_slike, br_bodova, odgovorioa, odgovoriob, odgovorioc)" _
             & "SELECT sif_pit, pitanje, odgovora, odgovorb, odgovorc, komentar, zakon, sif_slike, br_bodova, odgovorioa, odgovoriob, odgovorioc  " _
-            & "FROM(testovi)WHERE sif_pit IN (SELECT sif_pit FROM NovaFiks WHERE rb_fiksne=" & CStr(nBrojTesta) & ")"
+            & "FROM(testovi)WHERE sif_pit IN (SELECT sif_pit FROM NovaFiks WHERE rb_fiksne=" & nBrojTesta & ")"
 
 
             cmdobris = New OleDbCommand(strobris, conn)
@@ -1348,7 +1348,7 @@ Public Class frmTBrojB
             strpitanje1 = "SELECT PitanjaStrukt.* INTO Pitanja FROM PitanjaStrukt"
             strpitanje2 = "INSERT INTO Pitanja ( sif_pit, pitanje, odgovora, odgovorb, odgovorc, komentar, zakon, sif_slike, br_bodova, odgovorioa, odgovoriob, odgovorioc)" _
             & "SELECT sif_pit, pitanje, odgovora, odgovorb, odgovorc, komentar, zakon, sif_slike, br_bodova, odgovorioa, odgovoriob, odgovorioc  " _
-            & "FROM(testovi)WHERE sif_pit IN (SELECT sif_pit FROM NovaFiks WHERE rb_fiksne=" & CStr(nBrojTesta) & ")"
+            & "FROM(testovi)WHERE sif_pit IN (SELECT sif_pit FROM NovaFiks WHERE rb_fiksne=" & nBrojTesta & ")"
 
 
             cmdobris = New OleDbCommand(strobris, conn)

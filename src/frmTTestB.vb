@@ -190,7 +190,7 @@ Public Class frmTTestB
 
    Private Sub satVezba_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SatVezba.Tick
       counter += 1
-      lblSatVezba.Text = CStr(Int(counter / 60)) & " min."
+      lblSatVezba.Text = Int(counter / 60) & " min."
       ' Counter grows by one per tick (interval 1000 ms), so this fires once Int(counter / 60)
       ' reaches 91, i.e. at counter 5460.
       If Int(counter / 60) > 90 Then

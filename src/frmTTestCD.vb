@@ -58,7 +58,7 @@ Public Class frmTTestCD
             Dim cmd = New OleDbCommand(sqlText, conn)
             ' This is the total penalty points over all questions. It is the denominator of every
             ' error share, so it must be non-zero.
-            nSumNegativan = CInt(Int(cmd.ExecuteScalar()))
+            nSumNegativan = Int(cmd.ExecuteScalar())
             conn.Close()
 
             ' Fill keeps the connection open because it was opened here, so it is closed after.
