@@ -41,7 +41,7 @@ Public Class frmTTestB
 
    Private Sub frmTTestB_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
       Try
-         conn = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Application.StartupPath & "\L.mdb;Jet OLEDB:Database Password=DB_PASSWORD;")
+         conn = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Application.StartupPath & "\" & PutDoBaze & ";Jet OLEDB:Database Password=DB_PASSWORD;")
          conn.Open()
 
          Dim SqlSBB As String     'SUM(br_bodova)
